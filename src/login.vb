@@ -1,7 +1,7 @@
 Public Class login
     Public test As String
     Public test1 As String
-    Private Sub LINK_OUBLIE_MouseHover(sender As Object, e As EventArgs)
+    Private Sub LINK_OUBLIE_MouseHover(sender As Object, e As EventArgs) Handles LINK_OUBLIE.MouseHover
         LINK_OUBLIE.ForeColor = Color.Blue
     End Sub
 

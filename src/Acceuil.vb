@@ -1,0 +1,29 @@
+Public Class Acceuil
+    ' La page (formulaire sans bordure) affichée dans P2_CONTENU.
+    Private page As Form
+
+    ' Affiche une page dans la zone de contenu, une seule à la fois.
+    Public Sub Afficher(f As Form)
+        If page IsNot Nothing AndAlso page IsNot f Then page.Hide()
+        f.TopLevel = False
+        f.Dock = DockStyle.Fill
+        P2_CONTENU.Controls.Add(f)
+        f.Show()
+        f.BringToFront()
+        page = f
+    End Sub
+
+    ' Recopie la météo de la page chargée par WB à la connexion ; sans page, rien ne change.
+    Private Sub TEMPS_Tick(sender As Object, e As EventArgs) Handles TEMPS.Tick
+        Dim doc As HtmlDocument = WB.Document
+        If doc Is Nothing OrElse doc.GetElementById("wob_tm") Is Nothing Then Return
+        MCP.Text = doc.GetElementById("wob_loc").InnerText
+        MDEG.Text = doc.GetElementById("wob_tm").InnerText & " °C"
+        MINF.Text = doc.GetElementById("wob_dc").InnerText
+        MPIC.ImageLocation = doc.GetElementById("wob_tci").GetAttribute("src")
+    End Sub
+
+    Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
+        Application.Exit()
+    End Sub
+End Class

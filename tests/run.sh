@@ -1,0 +1,9 @@
+#!/usr/bin/env bash
+# The README's test command: installs and starts what is needed, builds, runs the tests under Xvfb.
+set -e
+cd "$(dirname "$0")/.."
+bash stubs/setup.sh
+[ -n "$DISPLAY" ] && xdpyinfo >/dev/null 2>&1 || export DISPLAY=:99
+export MONO_IOMAP=all
+dotnet build tests/eGRH.Tests.vbproj
+mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/eGRH.Tests.dll -noshadow
