@@ -27,6 +27,10 @@ Partial Class Acceuil
         Me.BunifuElipse1 = New ns1.BunifuElipse(Me.components)
         Me.P1_MENU = New ns1.BunifuGradientPanel()
         Me.BT_QUITTER = New ns1.BunifuFlatButton()
+        Me.BT_SYSTEM = New ns1.BunifuFlatButton()
+        Me.BT_NAVIGATION = New ns1.BunifuFlatButton()
+        Me.BT_PASSE = New ns1.BunifuFlatButton()
+        Me.BT_MAIL = New ns1.BunifuFlatButton()
         Me.UN = New System.Windows.Forms.Label()
         Me.ID_PIC = New System.Windows.Forms.PictureBox()
         Me.P3_SLIDE = New ns1.BunifuGradientPanel()
@@ -57,6 +61,10 @@ Partial Class Acceuil
         'P1_MENU
         '
         Me.P1_MENU.Controls.Add(Me.BT_QUITTER)
+        Me.P1_MENU.Controls.Add(Me.BT_SYSTEM)
+        Me.P1_MENU.Controls.Add(Me.BT_NAVIGATION)
+        Me.P1_MENU.Controls.Add(Me.BT_PASSE)
+        Me.P1_MENU.Controls.Add(Me.BT_MAIL)
         Me.P1_MENU.Controls.Add(Me.UN)
         Me.P1_MENU.Controls.Add(Me.ID_PIC)
         Me.P1_MENU.Dock = System.Windows.Forms.DockStyle.Left
@@ -82,6 +90,54 @@ Partial Class Acceuil
         Me.BT_QUITTER.Size = New System.Drawing.Size(200, 40)
         Me.BT_QUITTER.TabIndex = 20
         Me.BT_QUITTER.Textcolor = System.Drawing.Color.White
+        '
+        'BT_SYSTEM
+        '
+        Me.BT_SYSTEM.ButtonText = "Système"
+        Me.BT_SYSTEM.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_SYSTEM.Location = New System.Drawing.Point(0, 150)
+        Me.BT_SYSTEM.Name = "BT_SYSTEM"
+        Me.BT_SYSTEM.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_SYSTEM.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_SYSTEM.Size = New System.Drawing.Size(200, 40)
+        Me.BT_SYSTEM.TabIndex = 10
+        Me.BT_SYSTEM.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_NAVIGATION
+        '
+        Me.BT_NAVIGATION.ButtonText = "Navigateur"
+        Me.BT_NAVIGATION.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_NAVIGATION.Location = New System.Drawing.Point(0, 192)
+        Me.BT_NAVIGATION.Name = "BT_NAVIGATION"
+        Me.BT_NAVIGATION.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_NAVIGATION.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_NAVIGATION.Size = New System.Drawing.Size(200, 40)
+        Me.BT_NAVIGATION.TabIndex = 11
+        Me.BT_NAVIGATION.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_PASSE
+        '
+        Me.BT_PASSE.ButtonText = "Mot de passe"
+        Me.BT_PASSE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_PASSE.Location = New System.Drawing.Point(0, 234)
+        Me.BT_PASSE.Name = "BT_PASSE"
+        Me.BT_PASSE.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_PASSE.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_PASSE.Size = New System.Drawing.Size(200, 40)
+        Me.BT_PASSE.TabIndex = 12
+        Me.BT_PASSE.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_MAIL
+        '
+        Me.BT_MAIL.ButtonText = "Adresse e-mail"
+        Me.BT_MAIL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_MAIL.Location = New System.Drawing.Point(0, 276)
+        Me.BT_MAIL.Name = "BT_MAIL"
+        Me.BT_MAIL.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_MAIL.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_MAIL.Size = New System.Drawing.Size(200, 40)
+        Me.BT_MAIL.TabIndex = 13
+        Me.BT_MAIL.Textcolor = System.Drawing.Color.DimGray
         '
         'UN
         '
@@ -230,6 +286,10 @@ Partial Class Acceuil
     Friend WithEvents BunifuElipse1 As ns1.BunifuElipse
     Friend WithEvents P1_MENU As ns1.BunifuGradientPanel
     Friend WithEvents BT_QUITTER As ns1.BunifuFlatButton
+    Friend WithEvents BT_SYSTEM As ns1.BunifuFlatButton
+    Friend WithEvents BT_NAVIGATION As ns1.BunifuFlatButton
+    Friend WithEvents BT_PASSE As ns1.BunifuFlatButton
+    Friend WithEvents BT_MAIL As ns1.BunifuFlatButton
     Friend WithEvents UN As Label
     Friend WithEvents ID_PIC As PictureBox
     Friend WithEvents P3_SLIDE As ns1.BunifuGradientPanel

@@ -23,6 +23,23 @@ Public Class Acceuil
         MPIC.ImageLocation = doc.GetElementById("wob_tci").GetAttribute("src")
     End Sub
 
+    Private Sub BT_SYSTEM_Click(sender As Object, e As EventArgs) Handles BT_SYSTEM.Click
+        Afficher(F_SYSTEM)
+    End Sub
+
+    Private Sub BT_NAVIGATION_Click(sender As Object, e As EventArgs) Handles BT_NAVIGATION.Click
+        F_NAVIGATION.F_GOOG.Navigate("https://www.google.com/")
+        Afficher(F_NAVIGATION)
+    End Sub
+
+    Private Sub BT_PASSE_Click(sender As Object, e As EventArgs) Handles BT_PASSE.Click
+        ChangerPasse.Show()
+    End Sub
+
+    Private Sub BT_MAIL_Click(sender As Object, e As EventArgs) Handles BT_MAIL.Click
+        F_changerMail.Show()
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub

@@ -44,7 +44,7 @@ Public Class F_Mail
         client.Credentials = New Net.NetworkCredential(r1.Item("M"), P)
         ' Port 587 with EnableSsl set below means STARTTLS over SMTP.
         client.Port = 587
-        client.Host = "smtp.gmail.com"
+        client.Host = My.Settings.SmtpHost
 
         mail = New MailMessage
         mail.From = New MailAddress(r1.Item("M"))
@@ -76,7 +76,8 @@ Public Class F_Mail
             TB_DESCRIPTION.ResetText()
 
 
-            ' strFileName is not cleared here, so the next send attaches the same file again.
+            ' The attachment goes with this message only.
+            strFileName = Nothing
             Me.Hide()
 
         Catch ex As Exception

@@ -1,22 +1,6 @@
 ' Signing in, recovering a password and registering a manager, through login, Recuperer and Inscription.
 Public Class ConnexionTests
 
-    ' Types a text into a field as a user does: the field gets the focus first (its Enter handler runs).
-    Public Shared Sub Saisir(champ As Control, texte As String)
-        champ.FindForm().Activate()
-        champ.Focus()
-        champ.Text = texte
-    End Sub
-
-    Private Shared Sub Connecter(identifiant As String, passe As String)
-        Ui(Sub()
-               Forms.login.Show()
-               Saisir(Forms.login.TB_LOGIN, identifiant)
-               Saisir(Forms.login.TB_PASS, passe)
-               Forms.login.BT_CONNEXION.PerformClick()
-           End Sub)
-    End Sub
-
     <Fact>
     Public Sub LeBonMotDePasseOuvreAcceuilAvecLeNomEtLaPhoto()
         Connecter("admin", "admin")

@@ -10,6 +10,8 @@ Public Module Programme
     Public ReadOnly Messages As New List(Of String)
     ' Button pressed on the next message boxes.
     Public Reponse As DialogResult = DialogResult.OK
+    ' File chosen in the next file dialog (Nothing: the dialog is cancelled).
+    Public Fichier As String
 
     Private Sub Demarrer()
         If pompe IsNot Nothing Then Return
@@ -30,14 +32,48 @@ Public Module Programme
         pret.WaitOne()
     End Sub
 
-    ' Closes each message box with Reponse, keeping its text.
+    ' Closes each message box with Reponse, keeping its text, and answers each file dialog with Fichier.
     Private Sub Repondre(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(Champ(f, "msgbox_text")))
                 f.DialogResult = Reponse
+            ElseIf f.GetType().Name = "DialogForm" AndAlso Fichier Is Nothing Then
+                f.DialogResult = DialogResult.Cancel
+            ElseIf f.GetType().Name = "DialogForm" Then
+                Dim dialogue As Object = Champ(f, "owner")
+                CType(Champ(dialogue, "fileNameComboBox"), ComboBox).Text = Fichier
+                Fichier = Nothing
+                CType(Champ(dialogue, "openSaveButton"), Button).PerformClick()
             End If
         Next
+    End Sub
+
+    ' A private field of Mono's dialogs.
+    Private Function Champ(o As Object, nom As String) As Object
+        Dim t As Type = o.GetType()
+        Do Until t.GetField(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) IsNot Nothing
+            t = t.BaseType
+        Loop
+        Return t.GetField(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
+    End Function
+
+    ' Types a text into a field as a user does: the field gets the focus first (its Enter handler runs).
+    Public Sub Saisir(champ As Control, texte As String)
+        champ.FindForm().Activate()
+        champ.Focus()
+        champ.Text = texte
+    End Sub
+
+    ' Signs in through the login screen, as the program starts it.
+    Public Sub Connecter(identifiant As String, passe As String)
+        Ui(Sub()
+               Forms.login.Show()
+               Saisir(Forms.login.TB_LOGIN, identifiant)
+               Saisir(Forms.login.TB_PASS, passe)
+               Forms.login.BT_CONNEXION.PerformClick()
+           End Sub)
     End Sub
 
     ' Runs a on the UI thread; its exceptions come back to the test.
