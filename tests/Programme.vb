@@ -66,6 +66,11 @@ Public Module Programme
         champ.Text = texte
     End Sub
 
+    ' Clicks a control as the mouse does (also those that are not buttons, such as a clickable picture).
+    Public Sub Cliquer(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ' Signs in through the login screen, as the program starts it.
     Public Sub Connecter(identifiant As String, passe As String)
         Ui(Sub()
