@@ -76,19 +76,19 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property MenuColor As Color
         Public Property ItemAutoSize As RadialMenuItemAutoSize
         Public Property Name As String
-        Public ReadOnly Property Menu As New ContextMenuStrip
+        Private ReadOnly menu As New ContextMenuStrip
 
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
 
         Public Sub ShowPopup(screenPoint As Point)
-            Menu.Items.Clear()
+            menu.Items.Clear()
             For Each link In LinksPersistInfo
                 Dim item = link.Item
-                Menu.Items.Add(item.Caption, Nothing, Sub() item.PerformClick())
+                menu.Items.Add(item.Caption, Nothing, Sub() item.PerformClick())
             Next
-            Menu.Show(screenPoint)
+            menu.Show(screenPoint)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit : End Sub
@@ -107,13 +107,14 @@ Namespace DevExpress.XtraBars.Docking2010
         End Sub
     End Class
 
-    ' Draws its buttons side by side (image over caption); a click on a button raises the panel's Click.
+    ' Draws its buttons side by side; a click on a button raises the panel's Click.
     Public Class WindowsUIButtonPanel
         Inherits Control
         Public ReadOnly Property Buttons As New List(Of DevExpress.XtraEditors.ButtonPanel.IBaseButton)
 
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            SetStyle(ControlStyles.Selectable, False)
             Cursor = Cursors.Hand
         End Sub
 
@@ -122,22 +123,29 @@ Namespace DevExpress.XtraBars.Docking2010
             Return New Rectangle(i * w, 0, w, Height)
         End Function
 
+        ' Each button: its image inside a ring in ForeColor, its caption under it.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Dim textH = Font.Height + 2
+            e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
             For i = 0 To Buttons.Count - 1
                 Dim r = Slot(i), b = Buttons(i)
+                Dim d = Math.Max(8, Math.Min(r.Width, r.Height - textH) - 6)
+                Dim ring As New Rectangle(r.X + (r.Width - d) \ 2, 3, d, d)
+                Using pen As New Pen(ForeColor, 2)
+                    e.Graphics.DrawEllipse(pen, ring)
+                End Using
                 If b.Image IsNot Nothing Then
-                    Dim k = Math.Min(1.0, Math.Min((r.Width - 4) / b.Image.Width, (r.Height - textH - 4) / b.Image.Height))
+                    Dim k = Math.Min(1.0, d * 0.6 / Math.Max(b.Image.Width, b.Image.Height))
                     Dim w = CInt(b.Image.Width * k), h = CInt(b.Image.Height * k)
-                    e.Graphics.DrawImage(b.Image, r.X + (r.Width - w) \ 2, 2 + (r.Height - textH - 4 - h) \ 2, w, h)
+                    e.Graphics.DrawImage(b.Image, ring.X + (d - w) \ 2, ring.Y + (d - h) \ 2, w, h)
                 End If
-                TextRenderer.DrawText(e.Graphics, b.Caption, Font, New Rectangle(r.X, r.Bottom - textH, r.Width, textH), ForeColor, TextFormatFlags.HorizontalCenter)
+                TextRenderer.DrawText(e.Graphics, b.Caption, Font, New Rectangle(r.X, ring.Bottom + 2, r.Width, textH), ForeColor, TextFormatFlags.HorizontalCenter)
             Next
         End Sub
 
+        ' The buttons share the whole panel, so any click on a panel that has buttons presses one.
         Protected Overrides Sub OnClick(e As EventArgs)
-            Dim p = PointToClient(MousePosition)
-            If Enumerable.Range(0, Buttons.Count).Any(Function(i) Slot(i).Contains(p)) Then MyBase.OnClick(e)
+            If Buttons.Count > 0 Then MyBase.OnClick(e)
         End Sub
     End Class
 End Namespace

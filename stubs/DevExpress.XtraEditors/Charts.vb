@@ -144,7 +144,7 @@ Namespace DevExpress.XtraCharts
         Public Property Name As String
         Public ReadOnly Property Points As New SeriesPointCollection With {.Owner = Me}
 
-        Public ReadOnly Property LabelsShown As Boolean
+        Friend ReadOnly Property LabelsShown As Boolean
             Get
                 Return LabelsVisibility = DefaultBoolean.True OrElse (LabelsVisibility = DefaultBoolean.Default AndAlso TypeOf View Is PieSeriesView)
             End Get

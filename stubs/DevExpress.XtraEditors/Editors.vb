@@ -121,13 +121,10 @@ Namespace DevExpress.XtraEditors.Controls
             End Set
         End Property
 
-        Public Property SelectionStart As Date
+        Public ReadOnly Property SelectionStart As Date
             Get
                 Return sel
             End Get
-            Set(value As Date)
-                DateTime = value
-            End Set
         End Property
 
         Public Property EditValue As Object
