@@ -1,13 +1,8 @@
 ' Stand-in for Bunifu's text boxes, label, gradient panel, circle progress bar and separator.
 Namespace ns1
-    Public Class BunifuMaterialTextbox
+    ' A text box whose isPassword masks the text.
+    Public Class BunifuTextbox
         Inherits TextBox
-        Public Property HintForeColor As Color
-        Public Property HintText As String
-        Public Property LineFocusedColor As Color
-        Public Property LineIdleColor As Color
-        Public Property LineMouseHoverColor As Color
-        Public Property LineThickness As Integer
 
         Public Property isPassword As Boolean
             Get
@@ -19,21 +14,22 @@ Namespace ns1
         End Property
     End Class
 
+    Public Class BunifuMaterialTextbox
+        Inherits BunifuTextbox
+        Public Property HintForeColor As Color
+        Public Property HintText As String
+        Public Property LineFocusedColor As Color
+        Public Property LineIdleColor As Color
+        Public Property LineMouseHoverColor As Color
+        Public Property LineThickness As Integer
+    End Class
+
     Public Class BunifuMetroTextbox
-        Inherits TextBox
+        Inherits BunifuTextbox
         Public Property BorderColorFocused As Color
         Public Property BorderColorIdle As Color
         Public Property BorderColorMouseHover As Color
         Public Property BorderThickness As Integer
-
-        Public Property isPassword As Boolean
-            Get
-                Return PasswordChar <> ChrW(0)
-            End Get
-            Set(value As Boolean)
-                PasswordChar = If(value, "*"c, ChrW(0))
-            End Set
-        End Property
     End Class
 
     Public Class BunifuCustomLabel
