@@ -31,6 +31,8 @@ Partial Class Acceuil
         Me.BT_NAVIGATION = New ns1.BunifuFlatButton()
         Me.BT_PASSE = New ns1.BunifuFlatButton()
         Me.BT_MAIL = New ns1.BunifuFlatButton()
+        Me.BT_ACCEUIL = New ns1.BunifuFlatButton()
+        Me.BT_STAT = New ns1.BunifuFlatButton()
         Me.UN = New System.Windows.Forms.Label()
         Me.ID_PIC = New System.Windows.Forms.PictureBox()
         Me.P3_SLIDE = New ns1.BunifuGradientPanel()
@@ -65,6 +67,8 @@ Partial Class Acceuil
         Me.P1_MENU.Controls.Add(Me.BT_NAVIGATION)
         Me.P1_MENU.Controls.Add(Me.BT_PASSE)
         Me.P1_MENU.Controls.Add(Me.BT_MAIL)
+        Me.P1_MENU.Controls.Add(Me.BT_ACCEUIL)
+        Me.P1_MENU.Controls.Add(Me.BT_STAT)
         Me.P1_MENU.Controls.Add(Me.UN)
         Me.P1_MENU.Controls.Add(Me.ID_PIC)
         Me.P1_MENU.Dock = System.Windows.Forms.DockStyle.Left
@@ -138,6 +142,30 @@ Partial Class Acceuil
         Me.BT_MAIL.Size = New System.Drawing.Size(200, 40)
         Me.BT_MAIL.TabIndex = 13
         Me.BT_MAIL.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_ACCEUIL
+        '
+        Me.BT_ACCEUIL.ButtonText = "Tableau de bord"
+        Me.BT_ACCEUIL.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_ACCEUIL.Location = New System.Drawing.Point(0, 318)
+        Me.BT_ACCEUIL.Name = "BT_ACCEUIL"
+        Me.BT_ACCEUIL.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_ACCEUIL.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_ACCEUIL.Size = New System.Drawing.Size(200, 40)
+        Me.BT_ACCEUIL.TabIndex = 14
+        Me.BT_ACCEUIL.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_STAT
+        '
+        Me.BT_STAT.ButtonText = "Statistiques"
+        Me.BT_STAT.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_STAT.Location = New System.Drawing.Point(0, 360)
+        Me.BT_STAT.Name = "BT_STAT"
+        Me.BT_STAT.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_STAT.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_STAT.Size = New System.Drawing.Size(200, 40)
+        Me.BT_STAT.TabIndex = 15
+        Me.BT_STAT.Textcolor = System.Drawing.Color.DimGray
         '
         'UN
         '
@@ -290,6 +318,8 @@ Partial Class Acceuil
     Friend WithEvents BT_NAVIGATION As ns1.BunifuFlatButton
     Friend WithEvents BT_PASSE As ns1.BunifuFlatButton
     Friend WithEvents BT_MAIL As ns1.BunifuFlatButton
+    Friend WithEvents BT_ACCEUIL As ns1.BunifuFlatButton
+    Friend WithEvents BT_STAT As ns1.BunifuFlatButton
     Friend WithEvents UN As Label
     Friend WithEvents ID_PIC As PictureBox
     Friend WithEvents P3_SLIDE As ns1.BunifuGradientPanel

@@ -40,6 +40,14 @@ Public Class Acceuil
         F_changerMail.Show()
     End Sub
 
+    Private Sub BT_ACCEUIL_Click(sender As Object, e As EventArgs) Handles BT_ACCEUIL.Click
+        Afficher(F_Acceuil)
+    End Sub
+
+    Private Sub BT_STAT_Click(sender As Object, e As EventArgs) Handles BT_STAT.Click
+        Afficher(F_STAT)
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub

@@ -200,7 +200,7 @@ Public Class F_STAT
     ''' Rebuilds only the absence chart for the date on CH_DATE2. It reuses Abs from the last
     ''' presence computation rather than counting absences for this date.
     ''' </summary>
-    Private Sub CH_DATE2_DateTimeChanged(sender As Object, e As EventArgs)
+    Private Sub CH_DATE2_DateTimeChanged(sender As Object, e As EventArgs) Handles CH_DATE2.DateTimeChanged
         ' The label is empty until Load fills it, so a change raised while the designer sets the
         ' initial date is ignored.
         If LB_CH_DATE2.Text <> "" Then
