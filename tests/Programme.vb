@@ -12,6 +12,8 @@ Public Module Programme
     Public Reponse As DialogResult = DialogResult.OK
     ' File chosen in the next file dialog (Nothing: the dialog is cancelled).
     Public Fichier As String
+    ' Document of the last print preview shown (the timer closes each preview).
+    Public Apercu As Drawing.Printing.PrintDocument
 
     Private Sub Demarrer()
         If pompe IsNot Nothing Then Return
@@ -32,7 +34,7 @@ Public Module Programme
         pret.WaitOne()
     End Sub
 
-    ' Closes each message box with Reponse, keeping its text, and answers each file dialog with Fichier.
+    ' Closes each message box with Reponse, keeping its text, answers each file dialog with Fichier and closes each print preview, keeping its document.
     Private Sub Repondre(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
@@ -46,6 +48,9 @@ Public Module Programme
                 CType(Champ(dialogue, "fileNameComboBox"), ComboBox).Text = Fichier
                 Fichier = Nothing
                 CType(Champ(dialogue, "openSaveButton"), Button).PerformClick()
+            ElseIf TypeOf f Is PrintPreviewDialog Then
+                Apercu = CType(f, PrintPreviewDialog).Document
+                f.Close()
             End If
         Next
     End Sub
@@ -104,7 +109,7 @@ Public Module Programme
         con.Open()
         Dim cmd As New OracleCommand With {.Connection = con, .CommandText = texte}
         For Each v In valeurs
-            cmd.Parameters.Add(New OracleParameter With {.Value = v})
+            cmd.Parameters.Add(New OracleParameter With {.Value = v, .OracleDbType = If(TypeOf v Is Date, OracleDbType.Date, OracleDbType.Varchar2)})
         Next
         Dim r As OracleDataReader = cmd.ExecuteReader()
         Return If(r.Read(), r("V"), Nothing)
