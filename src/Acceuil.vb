@@ -13,6 +13,11 @@ Public Class Acceuil
         page = f
     End Sub
 
+    ' Le tableau de bord s'affiche à chaque ouverture.
+    Private Sub Acceuil_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Visible Then Afficher(F_Acceuil)
+    End Sub
+
     ' Recopie la météo de la page chargée par WB à la connexion ; sans page, rien ne change.
     Private Sub TEMPS_Tick(sender As Object, e As EventArgs) Handles TEMPS.Tick
         Dim doc As HtmlDocument = WB.Document

@@ -74,7 +74,6 @@ Public Class login
             Acceuil.ID_PIC.Image = Image.FromFile(DataT("Photo").ToString())
             Acceuil.UN.Text = DataT("nom_e")
             Acceuil.Show()
-            Acceuil.Afficher(F_Acceuil)
             Me.Hide()
         Else
             LBPASS.Visible = True

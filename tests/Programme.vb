@@ -79,6 +79,8 @@ Public Module Programme
     ' Signs in through the login screen, as the program starts it.
     Public Sub Connecter(identifiant As String, passe As String)
         Ui(Sub()
+               ' As in the program, login shows while Acceuil is closed.
+               Forms.Acceuil.Hide()
                Forms.login.Show()
                Saisir(Forms.login.TB_LOGIN, identifiant)
                Saisir(Forms.login.TB_PASS, passe)
