@@ -40,6 +40,10 @@ Public Class Acceuil
         F_changerMail.Show()
     End Sub
 
+    Private Sub BT_POINTAGE_Click(sender As Object, e As EventArgs) Handles BT_POINTAGE.Click
+        Afficher(F_POINTAGE)
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub
