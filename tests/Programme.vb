@@ -12,6 +12,8 @@ Public Module Programme
     Public Reponse As DialogResult = DialogResult.OK
     ' File chosen in the next file dialog (Nothing: the dialog is cancelled).
     Public Fichier As String
+    ' Document of the last print preview shown (each preview is closed once shown).
+    Public Apercu As Printing.PrintDocument
 
     Private Sub Demarrer()
         If pompe IsNot Nothing Then Return
@@ -32,7 +34,8 @@ Public Module Programme
         pret.WaitOne()
     End Sub
 
-    ' Closes each message box with Reponse, keeping its text, and answers each file dialog with Fichier.
+    ' Closes each message box with Reponse, keeping its text, answers each file dialog with Fichier
+    ' and closes each print preview, keeping its document.
     Private Sub Repondre(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
@@ -46,6 +49,9 @@ Public Module Programme
                 CType(Champ(dialogue, "fileNameComboBox"), ComboBox).Text = Fichier
                 Fichier = Nothing
                 CType(Champ(dialogue, "openSaveButton"), Button).PerformClick()
+            ElseIf TypeOf f Is PrintPreviewDialog Then
+                Apercu = CType(f, PrintPreviewDialog).Document
+                f.Close()
             End If
         Next
     End Sub
@@ -99,12 +105,13 @@ Public Module Programme
     End Sub
 
     ' Runs SQL on the program's database (the XE alias of App.config); gives the column V of the first row.
+    ' A Date value binds as a date, any other as text.
     Public Function Sql(texte As String, ParamArray valeurs() As Object) As Object
         Dim con As New OracleConnection("Data Source=XE")
         con.Open()
         Dim cmd As New OracleCommand With {.Connection = con, .CommandText = texte}
         For Each v In valeurs
-            cmd.Parameters.Add(New OracleParameter With {.Value = v})
+            cmd.Parameters.Add(New OracleParameter With {.Value = v, .OracleDbType = If(TypeOf v Is Date, OracleDbType.Date, OracleDbType.Varchar2)})
         Next
         Dim r As OracleDataReader = cmd.ExecuteReader()
         Return If(r.Read(), r("V"), Nothing)
