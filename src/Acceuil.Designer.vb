@@ -33,6 +33,7 @@ Partial Class Acceuil
         Me.BT_MAIL = New ns1.BunifuFlatButton()
         Me.BT_ACCEUIL = New ns1.BunifuFlatButton()
         Me.BT_STAT = New ns1.BunifuFlatButton()
+        Me.BT_POINTAGE = New ns1.BunifuFlatButton()
         Me.UN = New System.Windows.Forms.Label()
         Me.ID_PIC = New System.Windows.Forms.PictureBox()
         Me.P3_SLIDE = New ns1.BunifuGradientPanel()
@@ -69,6 +70,7 @@ Partial Class Acceuil
         Me.P1_MENU.Controls.Add(Me.BT_MAIL)
         Me.P1_MENU.Controls.Add(Me.BT_ACCEUIL)
         Me.P1_MENU.Controls.Add(Me.BT_STAT)
+        Me.P1_MENU.Controls.Add(Me.BT_POINTAGE)
         Me.P1_MENU.Controls.Add(Me.UN)
         Me.P1_MENU.Controls.Add(Me.ID_PIC)
         Me.P1_MENU.Dock = System.Windows.Forms.DockStyle.Left
@@ -166,6 +168,18 @@ Partial Class Acceuil
         Me.BT_STAT.Size = New System.Drawing.Size(200, 40)
         Me.BT_STAT.TabIndex = 15
         Me.BT_STAT.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_POINTAGE
+        '
+        Me.BT_POINTAGE.ButtonText = "Pointage"
+        Me.BT_POINTAGE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_POINTAGE.Location = New System.Drawing.Point(0, 402)
+        Me.BT_POINTAGE.Name = "BT_POINTAGE"
+        Me.BT_POINTAGE.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_POINTAGE.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_POINTAGE.Size = New System.Drawing.Size(200, 40)
+        Me.BT_POINTAGE.TabIndex = 16
+        Me.BT_POINTAGE.Textcolor = System.Drawing.Color.DimGray
         '
         'UN
         '
@@ -320,6 +334,7 @@ Partial Class Acceuil
     Friend WithEvents BT_MAIL As ns1.BunifuFlatButton
     Friend WithEvents BT_ACCEUIL As ns1.BunifuFlatButton
     Friend WithEvents BT_STAT As ns1.BunifuFlatButton
+    Friend WithEvents BT_POINTAGE As ns1.BunifuFlatButton
     Friend WithEvents UN As Label
     Friend WithEvents ID_PIC As PictureBox
     Friend WithEvents P3_SLIDE As ns1.BunifuGradientPanel
