@@ -31,6 +31,8 @@ Partial Class Acceuil
         Me.BT_NAVIGATION = New ns1.BunifuFlatButton()
         Me.BT_PASSE = New ns1.BunifuFlatButton()
         Me.BT_MAIL = New ns1.BunifuFlatButton()
+        Me.BT_RH = New ns1.BunifuFlatButton()
+        Me.BT_GE = New ns1.BunifuFlatButton()
         Me.UN = New System.Windows.Forms.Label()
         Me.ID_PIC = New System.Windows.Forms.PictureBox()
         Me.P3_SLIDE = New ns1.BunifuGradientPanel()
@@ -65,6 +67,8 @@ Partial Class Acceuil
         Me.P1_MENU.Controls.Add(Me.BT_NAVIGATION)
         Me.P1_MENU.Controls.Add(Me.BT_PASSE)
         Me.P1_MENU.Controls.Add(Me.BT_MAIL)
+        Me.P1_MENU.Controls.Add(Me.BT_RH)
+        Me.P1_MENU.Controls.Add(Me.BT_GE)
         Me.P1_MENU.Controls.Add(Me.UN)
         Me.P1_MENU.Controls.Add(Me.ID_PIC)
         Me.P1_MENU.Dock = System.Windows.Forms.DockStyle.Left
@@ -138,6 +142,30 @@ Partial Class Acceuil
         Me.BT_MAIL.Size = New System.Drawing.Size(200, 40)
         Me.BT_MAIL.TabIndex = 13
         Me.BT_MAIL.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_RH
+        '
+        Me.BT_RH.ButtonText = "Personnel"
+        Me.BT_RH.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_RH.Location = New System.Drawing.Point(0, 318)
+        Me.BT_RH.Name = "BT_RH"
+        Me.BT_RH.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_RH.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_RH.Size = New System.Drawing.Size(200, 40)
+        Me.BT_RH.TabIndex = 14
+        Me.BT_RH.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_GE
+        '
+        Me.BT_GE.ButtonText = "Fiche employé"
+        Me.BT_GE.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_GE.Location = New System.Drawing.Point(0, 360)
+        Me.BT_GE.Name = "BT_GE"
+        Me.BT_GE.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_GE.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_GE.Size = New System.Drawing.Size(200, 40)
+        Me.BT_GE.TabIndex = 15
+        Me.BT_GE.Textcolor = System.Drawing.Color.DimGray
         '
         'UN
         '
@@ -290,6 +318,8 @@ Partial Class Acceuil
     Friend WithEvents BT_NAVIGATION As ns1.BunifuFlatButton
     Friend WithEvents BT_PASSE As ns1.BunifuFlatButton
     Friend WithEvents BT_MAIL As ns1.BunifuFlatButton
+    Friend WithEvents BT_RH As ns1.BunifuFlatButton
+    Friend WithEvents BT_GE As ns1.BunifuFlatButton
     Friend WithEvents UN As Label
     Friend WithEvents ID_PIC As PictureBox
     Friend WithEvents P3_SLIDE As ns1.BunifuGradientPanel

@@ -40,6 +40,14 @@ Public Class Acceuil
         F_changerMail.Show()
     End Sub
 
+    Private Sub BT_RH_Click(sender As Object, e As EventArgs) Handles BT_RH.Click
+        Afficher(F_RH)
+    End Sub
+
+    Private Sub BT_GE_Click(sender As Object, e As EventArgs) Handles BT_GE.Click
+        Afficher(F_GE)
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub

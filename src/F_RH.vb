@@ -114,7 +114,7 @@ Public Class F_RH
             TB_ID.Text = "Chercher"
         End If
     End Sub
-    Private Sub TB_ID_Click(sender As Object, e As EventArgs) Handles Me.Click ' vider_cas_Clique
+    Private Sub TB_ID_Click(sender As Object, e As EventArgs) Handles TB_ID.Click ' vider_cas_Clique
         TB_ID.Text = ""
         TB_ID.ForeColor = Color.DimGray
     End Sub
