@@ -3,13 +3,13 @@
 set -e
 cd "$(dirname "$0")"
 need=""
-for p in mono-complete xvfb mariadb-server xdotool cups printer-driver-cups-pdf; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
+for p in mono-complete xvfb mariadb-server xdotool cups printer-driver-cups-pdf poppler-utils; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
 if [ -n "$need" ]; then
   apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need
 fi
 bash start-db.sh
 bash start-mail.sh
-# The printer: CUPS with a PDF queue (the PDF files land in /var/spool/cups-pdf/ANONYMOUS).
+# The printer: CUPS with a PDF queue (the PDF files land in ~/PDF, or /var/spool/cups-pdf/ANONYMOUS for anonymous jobs).
 pgrep -x cupsd >/dev/null || cupsd
 for i in $(seq 40); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd; lpoptions -d PDF >/dev/null; }

@@ -12,6 +12,8 @@ Public Module Programme
     Public Reponse As DialogResult = DialogResult.OK
     ' File chosen in the next file dialog (Nothing: the dialog is cancelled).
     Public Fichier As String
+    ' Document of the last print preview shown.
+    Public Apercu As Drawing.Printing.PrintDocument
 
     Private Sub Demarrer()
         If pompe IsNot Nothing Then Return
@@ -32,13 +34,19 @@ Public Module Programme
         pret.WaitOne()
     End Sub
 
-    ' Closes each message box with Reponse, keeping its text, and answers each file dialog with Fichier.
+    ' Closes each message box with Reponse, keeping its text, answers each file dialog with Fichier and
+    ' each print dialog with OK, and closes each print preview, keeping its document in Apercu.
     Private Sub Repondre(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(Champ(f, "msgbox_text")))
                 f.DialogResult = Reponse
+            ElseIf TypeOf f Is PrintPreviewDialog Then
+                Apercu = CType(f, PrintPreviewDialog).Document
+                f.Close()
+            ElseIf f.GetType().Name = "DialogForm" AndAlso TypeOf Champ(f, "owner") Is PrintDialog Then
+                CType(f.AcceptButton, Button).PerformClick()
             ElseIf f.GetType().Name = "DialogForm" AndAlso Fichier Is Nothing Then
                 f.DialogResult = DialogResult.Cancel
             ElseIf f.GetType().Name = "DialogForm" Then
@@ -64,6 +72,12 @@ Public Module Programme
         champ.FindForm().Activate()
         champ.Focus()
         champ.Text = texte
+    End Sub
+
+    ' Clicks a control as a user does: the pointer over its middle, then its Click.
+    Public Sub Cliquer(c As Control)
+        Cursor.Position = c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2))
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ' Signs in through the login screen, as the program starts it.
