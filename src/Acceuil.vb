@@ -57,6 +57,14 @@ Public Class Acceuil
         Afficher(F_POINTAGE)
     End Sub
 
+    Private Sub BT_RH_Click(sender As Object, e As EventArgs) Handles BT_RH.Click
+        Afficher(F_RH)
+    End Sub
+
+    Private Sub BT_GE_Click(sender As Object, e As EventArgs) Handles BT_GE.Click
+        Afficher(F_GE)
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub
