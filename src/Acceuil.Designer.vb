@@ -31,6 +31,7 @@ Partial Class Acceuil
         Me.BT_NAVIGATION = New ns1.BunifuFlatButton()
         Me.BT_PASSE = New ns1.BunifuFlatButton()
         Me.BT_MAIL = New ns1.BunifuFlatButton()
+        Me.BT_AN = New ns1.BunifuFlatButton()
         Me.UN = New System.Windows.Forms.Label()
         Me.ID_PIC = New System.Windows.Forms.PictureBox()
         Me.P3_SLIDE = New ns1.BunifuGradientPanel()
@@ -65,6 +66,7 @@ Partial Class Acceuil
         Me.P1_MENU.Controls.Add(Me.BT_NAVIGATION)
         Me.P1_MENU.Controls.Add(Me.BT_PASSE)
         Me.P1_MENU.Controls.Add(Me.BT_MAIL)
+        Me.P1_MENU.Controls.Add(Me.BT_AN)
         Me.P1_MENU.Controls.Add(Me.UN)
         Me.P1_MENU.Controls.Add(Me.ID_PIC)
         Me.P1_MENU.Dock = System.Windows.Forms.DockStyle.Left
@@ -138,6 +140,18 @@ Partial Class Acceuil
         Me.BT_MAIL.Size = New System.Drawing.Size(200, 40)
         Me.BT_MAIL.TabIndex = 13
         Me.BT_MAIL.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_AN
+        '
+        Me.BT_AN.ButtonText = "Anomalies et congés"
+        Me.BT_AN.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_AN.Location = New System.Drawing.Point(0, 318)
+        Me.BT_AN.Name = "BT_AN"
+        Me.BT_AN.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_AN.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_AN.Size = New System.Drawing.Size(200, 40)
+        Me.BT_AN.TabIndex = 14
+        Me.BT_AN.Textcolor = System.Drawing.Color.DimGray
         '
         'UN
         '
@@ -290,6 +304,7 @@ Partial Class Acceuil
     Friend WithEvents BT_NAVIGATION As ns1.BunifuFlatButton
     Friend WithEvents BT_PASSE As ns1.BunifuFlatButton
     Friend WithEvents BT_MAIL As ns1.BunifuFlatButton
+    Friend WithEvents BT_AN As ns1.BunifuFlatButton
     Friend WithEvents UN As Label
     Friend WithEvents ID_PIC As PictureBox
     Friend WithEvents P3_SLIDE As ns1.BunifuGradientPanel

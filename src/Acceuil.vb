@@ -40,6 +40,10 @@ Public Class Acceuil
         F_changerMail.Show()
     End Sub
 
+    Private Sub BT_AN_Click(sender As Object, e As EventArgs) Handles BT_AN.Click
+        Afficher(F_AN)
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub

@@ -114,7 +114,7 @@ Partial Public Class F_AN
     ''' Action buttons for every tab start disabled. Tabs 3 and 4 have no save button, so only
     ''' export, cancel and print are set for them.
     ''' </summary>
-    Private Sub F_AN_Load(sender As Object, e As EventArgs)
+    Private Sub F_AN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Label16.Text = ""
         BT_Enregister.Enabled = False

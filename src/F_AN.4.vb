@@ -94,9 +94,9 @@ Partial Public Class F_AN
 
 
     Private Sub BT_DATE2_Click(sender As Object, e As EventArgs) Handles BT_DATE2.Click
-        ' Clears CBOX_DEP and TB_ID2 before the date search.
-        CBOX_DEP.SelectedIndex = -1
-        TB_ID2.ResetText()
+        ' Clears CBOX_DEP2 and TB_ID3 before the date search.
+        CBOX_DEP2.SelectedIndex = -1
+        TB_ID3.ResetText()
         Dim MYCONN As String = "Data Source=XE;User Id=system;Password=YOUR_PASSWORD;"
         Dim CN As New OracleConnection(MYCONN)
         CN.Open()
@@ -150,8 +150,8 @@ Partial Public Class F_AN
 
 
     Private Sub BT_PERIODE2_Click(sender As Object, e As EventArgs) Handles BT_PERIODE2.Click
-        CBOX_DEP.SelectedIndex = -1
-        TB_ID2.ResetText()
+        CBOX_DEP2.SelectedIndex = -1
+        TB_ID3.ResetText()
         Dim MYCONN As String = "Data Source=XE;User Id=system;Password=YOUR_PASSWORD;"
         Dim CN As New OracleConnection(MYCONN)
         CN.Open()

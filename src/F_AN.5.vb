@@ -338,8 +338,8 @@ Partial Public Class F_AN
         Dim view As GridView = CType(sender, GridView)
         ' Only cells of the leave-type column are recolored, based on their displayed text. Values
         ' other than exactly ANNUEL or MALADIE keep the default color.
-        If e.Column.FieldName = "NATURE_dU_CONGÉ" Then
-            Dim category As String = view.GetRowCellDisplayText(e.RowHandle, view.Columns("NATURE_dU_CONGÉ"))
+        If e.Column.FieldName = "NATURE_DU_CONGÉ" Then
+            Dim category As String = view.GetRowCellDisplayText(e.RowHandle, view.Columns("NATURE_DU_CONGÉ"))
             If category = "ANNUEL" Then
                 e.Appearance.ForeColor = Color.DeepSkyBlue
             End If
