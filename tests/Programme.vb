@@ -12,6 +12,8 @@ Public Module Programme
     Public Reponse As DialogResult = DialogResult.OK
     ' File chosen in the next file dialog (Nothing: the dialog is cancelled).
     Public Fichier As String
+    ' Document of the last print preview shown (the timer closes each preview).
+    Public Apercu As Printing.PrintDocument
 
     Private Sub Demarrer()
         If pompe IsNot Nothing Then Return
@@ -32,13 +34,17 @@ Public Module Programme
         pret.WaitOne()
     End Sub
 
-    ' Closes each message box with Reponse, keeping its text, and answers each file dialog with Fichier.
+    ' Closes each message box with Reponse, keeping its text, answers each file dialog with Fichier
+    ' and closes each print preview, keeping its document.
     Private Sub Repondre(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(Champ(f, "msgbox_text")))
                 f.DialogResult = Reponse
+            ElseIf TypeOf f Is PrintPreviewDialog Then
+                Apercu = CType(f, PrintPreviewDialog).Document
+                f.Close()
             ElseIf f.GetType().Name = "DialogForm" AndAlso Fichier Is Nothing Then
                 f.DialogResult = DialogResult.Cancel
             ElseIf f.GetType().Name = "DialogForm" Then
