@@ -36,6 +36,7 @@ Partial Class Acceuil
         Me.BT_POINTAGE = New ns1.BunifuFlatButton()
         Me.BT_RH = New ns1.BunifuFlatButton()
         Me.BT_GE = New ns1.BunifuFlatButton()
+        Me.BT_AN = New ns1.BunifuFlatButton()
         Me.UN = New System.Windows.Forms.Label()
         Me.ID_PIC = New System.Windows.Forms.PictureBox()
         Me.P3_SLIDE = New ns1.BunifuGradientPanel()
@@ -75,6 +76,7 @@ Partial Class Acceuil
         Me.P1_MENU.Controls.Add(Me.BT_POINTAGE)
         Me.P1_MENU.Controls.Add(Me.BT_RH)
         Me.P1_MENU.Controls.Add(Me.BT_GE)
+        Me.P1_MENU.Controls.Add(Me.BT_AN)
         Me.P1_MENU.Controls.Add(Me.UN)
         Me.P1_MENU.Controls.Add(Me.ID_PIC)
         Me.P1_MENU.Dock = System.Windows.Forms.DockStyle.Left
@@ -208,6 +210,18 @@ Partial Class Acceuil
         Me.BT_GE.Size = New System.Drawing.Size(200, 40)
         Me.BT_GE.TabIndex = 18
         Me.BT_GE.Textcolor = System.Drawing.Color.DimGray
+        '
+        'BT_AN
+        '
+        Me.BT_AN.ButtonText = "Anomalies et congés"
+        Me.BT_AN.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BT_AN.Location = New System.Drawing.Point(0, 528)
+        Me.BT_AN.Name = "BT_AN"
+        Me.BT_AN.Normalcolor = System.Drawing.Color.Transparent
+        Me.BT_AN.OnHovercolor = System.Drawing.Color.DarkMagenta
+        Me.BT_AN.Size = New System.Drawing.Size(200, 40)
+        Me.BT_AN.TabIndex = 19
+        Me.BT_AN.Textcolor = System.Drawing.Color.DimGray
         '
         'UN
         '
@@ -365,6 +379,7 @@ Partial Class Acceuil
     Friend WithEvents BT_POINTAGE As ns1.BunifuFlatButton
     Friend WithEvents BT_RH As ns1.BunifuFlatButton
     Friend WithEvents BT_GE As ns1.BunifuFlatButton
+    Friend WithEvents BT_AN As ns1.BunifuFlatButton
     Friend WithEvents UN As Label
     Friend WithEvents ID_PIC As PictureBox
     Friend WithEvents P3_SLIDE As ns1.BunifuGradientPanel

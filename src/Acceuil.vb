@@ -65,6 +65,10 @@ Public Class Acceuil
         Afficher(F_GE)
     End Sub
 
+    Private Sub BT_AN_Click(sender As Object, e As EventArgs) Handles BT_AN.Click
+        Afficher(F_AN)
+    End Sub
+
     Private Sub BT_QUITTER_Click(sender As Object, e As EventArgs) Handles BT_QUITTER.Click
         Application.Exit()
     End Sub
