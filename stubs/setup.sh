@@ -3,7 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 need=""
-for p in mono-complete xvfb mariadb-server xdotool cups printer-driver-cups-pdf poppler-utils; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
+for p in mono-complete xvfb mariadb-server xdotool cups printer-driver-cups-pdf poppler-utils x11-utils; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
 if [ -n "$need" ]; then
   apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need
 fi
@@ -16,5 +16,5 @@ lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -m lsb/usr/cu
 # A display for the forms when there is none.
 if [ -z "$DISPLAY" ] || ! xdpyinfo >/dev/null 2>&1; then
   pgrep -f "Xvfb :99" >/dev/null || (Xvfb :99 -screen 0 1600x1000x24 >/dev/null 2>&1 &)
-  sleep 1
+  for i in $(seq 40); do xdpyinfo -display :99 >/dev/null 2>&1 && break; sleep 0.5; done
 fi

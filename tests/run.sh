@@ -6,4 +6,7 @@ bash stubs/setup.sh
 [ -n "$DISPLAY" ] && xdpyinfo >/dev/null 2>&1 || export DISPLAY=:99
 export MONO_IOMAP=all
 dotnet build tests/eGRH.Tests.vbproj
-mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/eGRH.Tests.dll -noshadow
+log=$(mktemp)
+run() { mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/eGRH.Tests.dll -noshadow 2>&1 | tee "$log"; return "${PIPESTATUS[0]}"; }
+# Now and then Mono fails to open the X display as it starts; such a run is started again.
+run || { grep -q "Could not open display" "$log" && run; }
