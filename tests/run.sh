@@ -9,4 +9,8 @@ dotnet build tests/eGRH.Tests.vbproj
 log=$(mktemp)
 run() { mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/eGRH.Tests.dll -noshadow 2>&1 | tee "$log"; return "${PIPESTATUS[0]}"; }
 # Now and then Mono fails to open the X display as it starts; such a run is started again.
-run || { grep -q "Could not open display" "$log" && run; }
+for try in 1 2 3; do
+  run && exit 0
+  grep -q "Could not open display" "$log" || exit 1
+done
+exit 1
