@@ -60,7 +60,11 @@ Public Class EmployesTests
                Cliquer(f.BT_Chercher)
                Assert.Equal({503}, Ids(f))
                Assert.Equal("Nom503", f.GridView1.GetRowCellValue(0, f.GridView1.Columns("NOM")))
+               Messages.Clear()
+               Saisir(f.TB_ID, "abc")
+               Cliquer(f.BT_Chercher)
            End Sub)
+        Assert.Equal({"Veuillez entrer l'ID de l'employé à chercher"}, Messages)
     End Sub
 
     <Fact>

@@ -3,7 +3,8 @@ Public Class MailTests
     Private Const Boite As String = "/var/lib/egrh-mail"
 
     Public Sub New()
-        ' Under the test runner the settings come from the runner's configuration: point the mail host at this machine.
+        ' In the runner's test domain, which has no entry assembly, Mono reads application settings from
+        ' System.dll's configuration, not from tests/App.config: point the mail host at this machine here.
         MySettings.Default("SmtpHost") = "localhost"
     End Sub
 
@@ -23,7 +24,7 @@ Public Class MailTests
                f.TB_OBJET.Text = objet
                f.TB_DESCRIPTION.Text = "Bonjour, voici le rapport."
                f.BT_Envoyer.PerformClick()
-               Assert.True(Not f.Visible, String.Join("|", Messages) & e_GRH.My.MySettings.Default.SmtpHost)
+               Assert.True(Not f.Visible, String.Join("|", Messages))
            End Sub)
         Return IO.File.ReadAllText(IO.Directory.GetFiles(Boite).Except(avant).Single())
     End Function

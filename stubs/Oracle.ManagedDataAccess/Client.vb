@@ -56,10 +56,13 @@ Namespace Global.Oracle.ManagedDataAccess.Client
         Public Property CommandText As String
         Public Property CommandType As CommandType = CommandType.Text
         Public ReadOnly Property Parameters As New List(Of OracleParameter)
+        ' The column each placeholder is compared with ("column = :name"), in order; Nothing for the others.
+        Private ReadOnly comparedColumns As New List(Of String)
 
         ' Each :name outside quotes becomes ? and takes the next parameter in order (binding by position).
         Friend Function ToMySql() As MySqlCommand
             Dim sql As New Text.StringBuilder, quote As Char = Nothing, i = 0
+            comparedColumns.Clear()
             While i < CommandText.Length
                 Dim c = CommandText(i)
                 If quote <> Nothing Then
@@ -71,6 +74,8 @@ Namespace Global.Oracle.ManagedDataAccess.Client
                     While i < CommandText.Length AndAlso (Char.IsLetterOrDigit(CommandText(i)) OrElse CommandText(i) = "_"c)
                         i += 1
                     End While
+                    Dim compared = Text.RegularExpressions.Regex.Match(sql.ToString(), "(\w+)\s*=\s*$")
+                    comparedColumns.Add(If(compared.Success, compared.Groups(1).Value, Nothing))
                     sql.Append("?"c)
                     Continue While
                 End If
@@ -90,7 +95,9 @@ Namespace Global.Oracle.ManagedDataAccess.Client
             Dim result As New OracleDataReader
             Connection.Inner.Open()
             Try
-                Using r = ToMySql().ExecuteReader()
+                Dim cmd = ToMySql()
+                CheckNumbers()
+                Using r = cmd.ExecuteReader()
                     For i = 0 To r.FieldCount - 1
                         result.Names.Add(OracleName(r.GetName(i), CommandText))
                     Next
@@ -105,6 +112,19 @@ Namespace Global.Oracle.ManagedDataAccess.Client
             End Try
             Return result
         End Function
+
+        ' Oracle turns text compared with a number column into a number and stops on text that is not
+        ' one (ORA-01722), where MariaDB finds no row: the column's type is looked up in the schema.
+        Private Sub CheckNumbers()
+            For i = 0 To Math.Min(Parameters.Count, comparedColumns.Count) - 1
+                Dim value = TryCast(Parameters(i).Value, String), number As Decimal
+                If comparedColumns(i) Is Nothing OrElse value = "" OrElse Decimal.TryParse(value, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, number) Then Continue For
+                Using column As New MySqlCommand("select count(*) from information_schema.columns where table_schema = database() and column_name = ? and numeric_precision is not null", Connection.Inner)
+                    column.Parameters.Add(New MySqlParameter With {.Value = comparedColumns(i)})
+                    If CLng(column.ExecuteScalar()) > 0 Then Throw New InvalidOperationException("ORA-01722: invalid number")
+                End Using
+            Next
+        End Sub
 
         ' Oracle names unquoted identifiers and expressions in upper case; a quoted alias keeps its case.
         Friend Shared Function OracleName(name As String, sql As String) As String
