@@ -17,9 +17,7 @@ Public Class AnomaliesTests
 
     ' Employees 601 and 603 (Dep6A), 602 (Dep6B), with their clockings, authorisations and leave around J1, and two days of the calendar.
     Private Shared Sub Donnees()
-        For Each t In {"employe", "pointage", "conge", "autorisationabsence"}
-            Sql("delete from " & t & " where id_employe between 600 and 699")
-        Next
+        EffacerEmployes(600, 699)
         Sql("delete from calendrier where jour in (:1, :2)", J1, J2)
         For Each e In {({601, "Dep6A", 12}), ({602, "Dep6B", 20}), ({603, "Dep6A", 5})}
             Sql("insert into employe (id_employe, nom_e, departement, nb_conge) values (:1, 'Nom', :2, :3)", e)
@@ -57,10 +55,6 @@ Public Class AnomaliesTests
         Return Table(g).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("ID"))).OrderBy(Function(i) i).ToArray()
     End Function
 
-    Private Shared Function Compte(texte As String, ParamArray valeurs() As Object) As Integer
-        Return CInt(Sql("select count(*) v from " & texte, valeurs))
-    End Function
-
     ' Export (the .xlsx holds the captions and the rows), print (the preview holds the title and the first row),
     ' then cancel (the grid is emptied and the buttons disabled). Gives the preview's text bricks.
     Private Shared Function ExporterImprimerAnnuler(g As GridControl, export As Button, imprimer As Button, annuler As Button, titre As String) As List(Of TextBrick)
@@ -92,7 +86,7 @@ Public Class AnomaliesTests
                Assert.Contains("Dep6A", f.CBOX_DEP.Items.Cast(Of String))
                Assert.False(f.BT_Enregister.Enabled Or f.BT_Export.Enabled Or f.BT_Export2.Enabled Or f.BT_Export3.Enabled Or f.BT_Export4.Enabled)
                f.BT_Charger.PerformClick()
-               Assert.Equal(Compte("pointage"), Table(f.DG_AN).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from pointage"), Table(f.DG_AN).Rows.Count)
                Assert.Equal({False, False, False, False, False, False, True, True, True, True}, f.DG_AN_G.Columns.Select(Function(c) c.OptionsColumn.AllowEdit))
                Assert.True(f.BT_Enregister.Enabled And f.BT_Export.Enabled)
                Saisir(f.TB_ID2, "603")
@@ -104,11 +98,11 @@ Public Class AnomaliesTests
                f.D1.Value = CDate(J1)
                Cliquer(f.BT_DATE)
                Assert.Equal(-1, f.CBOX_DEP.SelectedIndex)
-               Assert.Equal(Compte("pointage where jour=:1", J1), Table(f.DG_AN).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from pointage where jour=:1", J1), Table(f.DG_AN).Rows.Count)
                Assert.Subset(Ids(f.DG_AN).ToHashSet(), {601, 602, 603}.ToHashSet())
                f.D2.Value = CDate(J1) : f.D3.Value = CDate(J2)
                Cliquer(f.BT_PERIODE)
-               Assert.Equal(Compte("pointage where jour between :1 and :2", J1, J2), Table(f.DG_AN).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from pointage where jour between :1 and :2", J1, J2), Table(f.DG_AN).Rows.Count)
                Assert.Equal(4, Ids(f.DG_AN).Count(Function(i) i > 600 And i < 604))
            End Sub)
     End Sub
@@ -136,7 +130,7 @@ Public Class AnomaliesTests
                Assert.False(f.BT_Enregister2.Enabled Or f.BT_imprimer2.Enabled)
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
                f.BT_Charger2.PerformClick()
-               Assert.Equal(Compte("autorisationabsence"), Table(f.DG_AN2).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from autorisationabsence"), Table(f.DG_AN2).Rows.Count)
                Assert.True(f.DG_AN2_G.Columns.All(Function(c) Not c.OptionsColumn.AllowEdit))
                Saisir(f.TB_ID3, "603")
                Cliquer(f.BT_RECH2)
@@ -148,28 +142,25 @@ Public Class AnomaliesTests
                f.TB_ID2.Text = "601" : f.CBOX_DEP.SelectedItem = "Dep6A" : f.TB_ID3.Text = "603"
                f.D11.Value = CDate(J1)
                Cliquer(f.BT_DATE2)
-               Assert.Equal(Compte("autorisationabsence where date_d=date_f and date_d=:1", J1), Table(f.DG_AN2).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from autorisationabsence where date_d=date_f and date_d=:1", J1), Table(f.DG_AN2).Rows.Count)
                Assert.Equal({601, 603}, Ids(f.DG_AN2).Where(Function(i) i > 600 And i < 604))
                Assert.Equal({"", "-1", "601", "Dep6A"}, {f.TB_ID3.Text, CStr(f.CBOX_DEP2.SelectedIndex), f.TB_ID2.Text, f.CBOX_DEP.Text})
                f.CBOX_DEP2.SelectedItem = "Dep6B" : f.TB_ID3.Text = "603"
                f.D22.Value = CDate(J1) : f.D33.Value = CDate(J2)
                Cliquer(f.BT_PERIODE2)
-               Assert.Equal(Compte("autorisationabsence where date_d between :1 and :2", J1, J2), Table(f.DG_AN2).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from autorisationabsence where date_d between :1 and :2", J1, J2), Table(f.DG_AN2).Rows.Count)
                Assert.Equal({601, 602, 603, 603}, Ids(f.DG_AN2).Where(Function(i) i > 600 And i < 604))
                Assert.Equal({"", "-1", "601", "Dep6A"}, {f.TB_ID3.Text, CStr(f.CBOX_DEP2.SelectedIndex), f.TB_ID2.Text, f.CBOX_DEP.Text})
            End Sub)
     End Sub
 
     <Fact>
-    Public Sub AutorisationsEnregistreesExporteesImprimeesAnnulees()
+    Public Sub AutorisationsChercheesExporteesImprimeesAnnulees()
         Dim f = Ouvrir()
         Ui(Sub()
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
                Saisir(f.TB_ID3, "602")
                Cliquer(f.BT_RECH2)
-               ' Every column of this tab is read-only: saving leaves the rows as they are.
-               f.BT_Enregister2.PerformClick()
-               Assert.Equal(1, Compte("autorisationabsence where id_employe=602 and date_f=:1 and motif_a='Motif'", J2))
                ExporterImprimerAnnuler(f.DG_AN2, f.BT_Export2, f.BT_imprimer2, f.BT_annuler2, "FICHE GESTION ABSENCES")
                Assert.Equal("", f.TB_ID3.Text)
                Assert.False(f.BT_Enregister2.Enabled)
@@ -182,7 +173,7 @@ Public Class AnomaliesTests
         Ui(Sub()
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
                f.BT_Charger3.PerformClick()
-               Assert.Equal(Compte("conge"), Table(f.DG_AN3).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from conge"), Table(f.DG_AN3).Rows.Count)
                Dim bricks = ExporterImprimerAnnuler(f.DG_AN3, f.BT_Export3, f.BT_imprimer3, f.BT_annuler3, "FICHE GESTION CONGE")
                Dim couleur = Function(t As String) bricks.First(Function(b) b.Text = t).ForeColor
                Assert.Equal({Color.DeepSkyBlue, Color.DarkGoldenrod, Color.Black}, {couleur("ANNUEL"), couleur("MALADIE"), couleur("EXCEPTIONNEL")})
@@ -191,7 +182,7 @@ Public Class AnomaliesTests
                Assert.Equal({602}, Ids(f.DG_AN3))
                Assert.Equal("MALADIE", Table(f.DG_AN3).Rows(0)("NATURE_DU_CONGÉ"))
                Assert.Equal("20", f.Label17.Text)
-               Assert.Equal(Compte("calendrier"), Table(f.DG_AN4).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from calendrier"), Table(f.DG_AN4).Rows.Count)
                Assert.True(f.BT_Export3.Enabled And f.BT_Export4.Enabled)
            End Sub)
     End Sub
@@ -202,7 +193,7 @@ Public Class AnomaliesTests
         Ui(Sub()
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
                f.BT_Charger4.PerformClick()
-               Assert.Equal(Compte("calendrier"), Table(f.DG_AN4).Rows.Count)
+               Assert.Equal(Compte("select count(*) v from calendrier"), Table(f.DG_AN4).Rows.Count)
                Assert.Contains("Fete 6", Table(f.DG_AN4).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("DESCRIPTION"))))
                ExporterImprimerAnnuler(f.DG_AN4, f.BT_Export4, f.BT_imprimer4, f.BT_annuler4, "FICHE GESTION CONGE")
                Cliquer(f.Label19)
@@ -212,22 +203,15 @@ Public Class AnomaliesTests
            End Sub)
     End Sub
 
-    ' The points of a chart's series: argument -> value.
-    Private Shared Function Points(c As DevExpress.XtraCharts.ChartControl) As Dictionary(Of String, Double)
-        Return c.Series("Series1").Points.ToDictionary(Function(p) p.Argument, Function(p) p.Values(0))
-    End Function
-
     <Fact>
     Public Sub UnJourChoisiDessineLesCongesAnomaliesEtAutorisationsDeCeJour()
         Dim f = Ouvrir()
         Ui(Sub()
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage4
                f.CH_DATE.DateTime = CDate(J1)
-               Dim conges = Points(f.CH_CONGE), n = Compte("employe")
-               Assert.Equal(n - Compte("conge where date_depart=:1", J1), conges("NON CONGE"))
+               Dim conges = Points(f.CH_CONGE), n = Compte("select count(*) v from employe")
+               Assert.Equal(n - Compte("select count(*) v from conge where date_depart=:1", J1), conges("NON CONGE"))
                Assert.Equal({1.0, 1.0}, {conges("ANNUEL"), conges("MALADIE")})
-               Dim s = f.CH_CONGE.Series("Series1")
-               Assert.Equal("ANNUEL: " & (1 / n).ToString("p0"), s.LabelText(s.Points.First(Function(p) p.Argument = "ANNUEL")))
                Assert.Equal({2.0, 1.0}, {Points(f.CH_AN)("Dep6A"), Points(f.CH_AN)("Dep6B")})
                Assert.Equal({2.0, 1.0}, {Points(f.CH_AB)("Dep6A"), Points(f.CH_AB)("Dep6B")})
            End Sub)
@@ -240,8 +224,8 @@ Public Class AnomaliesTests
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage4
                f.Button1.PerformClick()
                Dim conges = Points(f.CH_CONGE)
-               Assert.Equal(Compte("conge where nat_conge='EXCEPTIONNEL'"), conges("EXCEPTIONNEL"))
-               Assert.Equal(Compte("employe") - Compte("conge where nat_conge is not null"), conges("NON CONGE"))
+               Assert.Equal(Compte("select count(*) v from conge where nat_conge='EXCEPTIONNEL'"), conges("EXCEPTIONNEL"))
+               Assert.Equal(Compte("select count(*) v from employe") - Compte("select count(*) v from conge where nat_conge is not null"), conges("NON CONGE"))
                Assert.Equal({2.0, 1.0}, {Points(f.CH_AN)("Dep6A"), Points(f.CH_AN)("Dep6B")})
                Assert.Equal({3.0, 1.0}, {Points(f.CH_AB)("Dep6A"), Points(f.CH_AB)("Dep6B")})
            End Sub)

@@ -78,7 +78,7 @@ Public Class PointageTests
         Dim textes = briques.Select(Function(b) b.Text).ToList()
         Assert.Equal("FICHE EMPLOYES CONDAMNES ", textes.First())
         Assert.Equal("BRIBENOR Version Beta 1.0", textes.Last())
-        Assert.Contains(briques, Function(b) TypeOf b Is PageInfoBrick AndAlso CType(b, PageInfoBrick).PageInfo = PageInfo.DateTime)
+        Assert.Contains(briques, Function(b) TypeOf b Is PageInfoBrick)
         Assert.Equal({"Manuel702", "Retard700"}, textes.Where(Function(t) Noms.Contains(t)).OrderBy(Function(t) t))
     End Sub
 

@@ -54,9 +54,6 @@ Public Module Programme
                 CType(Champ(dialogue, "fileNameComboBox"), ComboBox).Text = Fichier
                 Fichier = Nothing
                 CType(Champ(dialogue, "openSaveButton"), Button).PerformClick()
-            ElseIf TypeOf f Is PrintPreviewDialog Then
-                Apercu = CType(f, PrintPreviewDialog).Document
-                f.Close()
             End If
         Next
     End Sub
@@ -122,5 +119,22 @@ Public Module Programme
         Next
         Dim r As OracleDataReader = cmd.ExecuteReader()
         Return If(r.Read(), r("V"), Nothing)
+    End Function
+
+    ' A count in the database: the column V of a SELECT.
+    Public Function Compte(texte As String, ParamArray valeurs() As Object) As Integer
+        Return CInt(Sql(texte, valeurs))
+    End Function
+
+    ' Removes employees premier to dernier with their leave, clockings and absence authorisations.
+    Public Sub EffacerEmployes(premier As Integer, dernier As Integer)
+        For Each t In {"employe", "conge", "pointage", "autorisationabsence"}
+            Sql("delete from " & t & " where id_employe between :1 and :2", premier, dernier)
+        Next
+    End Sub
+
+    ' The points of a chart's series: argument -> value.
+    Public Function Points(c As DevExpress.XtraCharts.ChartControl) As Dictionary(Of String, Double)
+        Return c.Series("Series1").Points.ToDictionary(Function(p) p.Argument, Function(p) p.Values(0))
     End Function
 End Module

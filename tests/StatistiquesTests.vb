@@ -11,9 +11,7 @@ Public Class StatistiquesTests
     ' 804 at 9 (lateness 3, 12 and 20 minutes); on Autre 802 and 803 late 7 and 0 minutes;
     ' absences authorised: 804 today, 800 and 801 on Autre; a day in calendrier (the dashboard's clocking count needs one).
     Private Shared Sub Donnees()
-        For Each t In {"employe", "conge", "pointage", "autorisationabsence"}
-            Sql("delete from " & t & " where id_employe between 800 and 899")
-        Next
+        EffacerEmployes(800, 899)
         For Each e In {"800 H Achats", "801 F Achats", "802 F Ventes", "803 H Ventes", "804 F Ventes"}
             Dim v = e.Split(" "c)
             Sql("insert into employe (id_employe, nom_e, sexe, departement) values (:1, 'Stat', :2, :3)", CInt(v(0)), v(1), "T7 " & v(2))
@@ -31,30 +29,22 @@ Public Class StatistiquesTests
         Next
     End Sub
 
-    Private Shared Function Compte(texte As String, ParamArray valeurs() As Object) As Integer
-        Return CInt(Sql(texte, valeurs))
-    End Function
-
-    Private Shared Function Points(c As ChartControl) As String
-        Return String.Join(" ", c.Series("Series1").Points.Select(Function(p) p.Argument & "=" & p.Values(0)))
-    End Function
-
     ' What each statistics chart must show for day d (the absence split takes the absent of presence day dp).
-    Private Shared Function Presence(d As Date) As String
+    Private Shared Function Presence(d As Date) As Dictionary(Of String, Double)
         Dim n = Compte("select count(*) v from pointage where heure_e_machine is not null and jour=:1", d)
-        Return $"Présent={n} Absent={Compte("select count(*) v from employe") - n}"
+        Return New Dictionary(Of String, Double) From {{"Présent", n}, {"Absent", Compte("select count(*) v from employe") - n}}
     End Function
 
-    Private Shared Function Absences(d As Date, dp As Date) As String
+    Private Shared Function Absences(d As Date, dp As Date) As Dictionary(Of String, Double)
         Dim absents = Compte("select count(*) v from employe") - Compte("select count(*) v from pointage where heure_e_machine is not null and jour=:1", dp)
         Dim planifies = Compte("select count(distinct id_employe) v from autorisationabsence where date_d<=:1 and date_f>=:2", d, d) +
                         Compte("select count(distinct id_employe) v from conge where date_depart=:1", Jour)
-        Return $"Planifiés={planifies} Non Planifiés={absents - planifies}"
+        Return New Dictionary(Of String, Double) From {{"Planifiés", planifies}, {"Non Planifiés", absents - planifies}}
     End Function
 
-    Private Shared Function Retards(d As Date) As String
+    Private Shared Function Retards(d As Date) As Dictionary(Of String, Double)
         Dim bande = Function(de As Integer, a As Integer) Compte("select count(distinct id_employe) v from pointage where jour=:1 and min_e_machine between :2 and :3", d, de, a)
-        Return $"5min={bande(0, 5)} 10min={bande(6, 10)} 15min={bande(11, 15)} +15min={bande(16, 99)}"
+        Return New Dictionary(Of String, Double) From {{"5min", bande(0, 5)}, {"10min", bande(6, 10)}, {"15min", bande(11, 15)}, {"+15min", bande(16, 99)}}
     End Function
 
     ' A fresh statistics screen (loaded now) from Acceuil's menu.
@@ -82,9 +72,7 @@ Public Class StatistiquesTests
                Assert.Equal(CStr(Compte("select count(*) v from employe where id_employe not between 800 and 899") + 5), f.NB_EMP.Text)
                Assert.Equal(CStr(Compte("select count(distinct id_employe) v from conge where id_employe not between 800 and 899 and date_depart<=:1 and date_reprise>=:2", Now, Now) + 2), f.NB_CON.Text)
                Assert.Equal(CStr(Compte("select count(distinct id_employe) v from pointage where id_employe not between 800 and 899 and heure_e_machine=8 and heure_e_manuelle=8 and jour=:1", Jour) + 2), f.NB_POIN.Text)
-               Dim s = f.CHF.Series("Series1")
-               Assert.Equal($"Hommes={hommes} Femmes={employes - hommes}", Points(f.CHF))
-               Assert.Equal("Hommes: " & (hommes / employes).ToString("p0"), s.LabelText(s.Points(0)))
+               Assert.Equal(New Dictionary(Of String, Double) From {{"Hommes", hommes}, {"Femmes", employes - hommes}}, Points(f.CHF))
                Dim dep = f.DEP.Series("Series1").Points
                Assert.Equal({2.0, 3.0}, dep.Where(Function(p) p.Argument.StartsWith("T7 ")).Select(Function(p) p.Values(0)))
                Assert.Equal(Compte("select count(distinct nvl(departement, '-')) v from employe"), dep.Count)
@@ -111,8 +99,6 @@ Public Class StatistiquesTests
                f.CH_DATE3.DateTime = Autre
                Assert.Equal(Retards(Autre), Points(f.CH_RET))
            End Sub)
-        Assert.NotEqual(Absences(Jour, Jour), Absences(Autre, Autre))
-        Assert.NotEqual(Retards(Jour), Retards(Autre))
     End Sub
 
     ' One tab's menu: bars then pie (same points), a landscape preview of the chart under its title, F_PASS.

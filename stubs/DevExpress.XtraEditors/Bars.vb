@@ -152,7 +152,6 @@ End Namespace
 
 Namespace DevExpress.XtraBars.ToastNotifications
     Public Enum ToastNotificationTemplate
-        Text01
         ImageAndText04
     End Enum
 
@@ -164,14 +163,11 @@ Namespace DevExpress.XtraBars.ToastNotifications
 
     Public Class ToastNotification
         Implements IToastNotificationProperties
-        Public Property ID As Object
         Public Property Header As String Implements IToastNotificationProperties.Header
         Public Property Body As String Implements IToastNotificationProperties.Body
-        Public Property Body2 As String
         Public Property Image As Image Implements IToastNotificationProperties.Image
-        Public Property Template As ToastNotificationTemplate
         Public Sub New(id As Object, image As Image, header As String, body As String, body2 As String, template As ToastNotificationTemplate)
-            Me.ID = id : Me.Image = image : Me.Header = header : Me.Body = body : Me.Body2 = body2 : Me.Template = template
+            Me.Image = image : Me.Header = header : Me.Body = body
         End Sub
     End Class
 

@@ -151,7 +151,7 @@ Namespace DevExpress.XtraCharts
         End Property
 
         ' The label drawn for a point: TextPattern with {A} (argument), {V} (value), {VP} (share of the series' total), each with an optional format.
-        Public Function LabelText(p As SeriesPoint) As String
+        Friend Function LabelText(p As SeriesPoint) As String
             Dim total = Points.Sum(Function(q) q.Values(0))
             Dim pattern = If(Label.TextPattern = "", "{V}", Label.TextPattern)
             Return Regex.Replace(pattern, "\{(A|V|VP)(?::([^}]*))?\}",

@@ -66,9 +66,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class EditorButton
-        Public Property Kind As ButtonPredefines
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
         End Sub
     End Class
 

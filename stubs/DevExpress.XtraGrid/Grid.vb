@@ -38,7 +38,7 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        ' A DataTable, a DataSet (its first table) or a DataView.
+        ' A DataTable.
         Public Property DataSource As Object
             Get
                 Return _source
@@ -51,9 +51,7 @@ Namespace DevExpress.XtraGrid
 
         Friend ReadOnly Property List As DataView
             Get
-                If TypeOf _source Is DataSet Then Return CType(_source, DataSet).Tables(0).DefaultView
-                If TypeOf _source Is DataTable Then Return CType(_source, DataTable).DefaultView
-                Return TryCast(_source, DataView)
+                Return TryCast(_source, DataTable)?.DefaultView
             End Get
         End Property
 
@@ -62,10 +60,9 @@ Namespace DevExpress.XtraGrid
             Grid.Columns.Clear()
             If List Is Nothing Then Return
             View.Populate(List.Table)
-            For Each c In View.Columns.Where(Function(x) x.Visible)
-                c.Cell = New DataGridViewTextBoxColumn With {.DataPropertyName = c.FieldName, .HeaderText = c.Caption, .Tag = c,
-                    .Name = c.FieldName, .SortMode = DataGridViewColumnSortMode.Automatic}
-                Grid.Columns.Add(c.Cell)
+            For Each c In View.Columns
+                Grid.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = c.FieldName, .HeaderText = c.Caption, .Tag = c,
+                    .Name = c.FieldName, .SortMode = DataGridViewColumnSortMode.Automatic})
             Next
             Grid.DataSource = List
         End Sub
@@ -130,21 +127,19 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Friend Function CellStyle(rowHandle As Integer, column As GridColumn, fore As Color, back As Color) As AppearanceObject
-            Dim e As New RowCellStyleEventArgs With {.RowHandle = rowHandle, .Column = column, .CellValue = GetRowCellValue(rowHandle, column),
+            Dim e As New RowCellStyleEventArgs With {.RowHandle = rowHandle, .Column = column,
                 .Appearance = New AppearanceObject With {.ForeColor = fore, .BackColor = back}}
             RaiseEvent RowCellStyle(Me, e)
             Return e.Appearance
         End Function
 
-        ' Columns made from the data follow the bound table's fields, keeping the settings of those that stay;
-        ' columns the designer declared are left as they are.
+        ' The columns follow the bound table's fields, keeping the settings of those that stay.
         Friend Sub Populate(t As DataTable)
-            If Columns.Any(Function(c) Not c.Auto) Then Return
             For Each c In Columns.Where(Function(x) Not t.Columns.Contains(x.FieldName)).ToList()
                 Columns.Remove(c)
             Next
             For Each dc As DataColumn In t.Columns
-                If Columns(dc.ColumnName) Is Nothing Then Columns.Add(New GridColumn With {.FieldName = dc.ColumnName, .Auto = True})
+                If Columns(dc.ColumnName) Is Nothing Then Columns.Add(New GridColumn With {.FieldName = dc.ColumnName})
             Next
         End Sub
     End Class
@@ -153,7 +148,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits EventArgs
         Public Property RowHandle As Integer
         Public Property Column As GridColumn
-        Public Property CellValue As Object
         Public Property Appearance As AppearanceObject
     End Class
 
@@ -178,22 +172,13 @@ End Namespace
 
 Namespace DevExpress.XtraGrid.Columns
     Public Class GridColumn
-        Private _caption As String
-        Friend Auto As Boolean
-        Friend Cell As DataGridViewColumn
-        Public Property Name As String
         Public Property FieldName As String
-        Public Property Visible As Boolean = True
         Public ReadOnly Property OptionsColumn As New OptionsColumn
 
-        Public Property Caption As String
+        Public ReadOnly Property Caption As String
             Get
-                Return If(_caption, FieldName)
+                Return FieldName
             End Get
-            Set(value As String)
-                _caption = value
-                If Cell IsNot Nothing Then Cell.HeaderText = value
-            End Set
         End Property
     End Class
 
@@ -206,15 +191,8 @@ Namespace DevExpress.XtraGrid.Columns
 
         Default Public Overloads ReadOnly Property Item(fieldName As String) As GridColumn
             Get
-                Return If(Me.FirstOrDefault(Function(c) c.FieldName = fieldName),
-                    Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)))
+                Return Me.FirstOrDefault(Function(c) c.FieldName = fieldName)
             End Get
         End Property
-
-        Public Sub AddRange(columns As GridColumn())
-            For Each c In columns
-                Add(c)
-            Next
-        End Sub
     End Class
 End Namespace

@@ -26,30 +26,22 @@ Namespace DevExpress.XtraPrintingLinks
         End Sub
 
         Friend Overrides Sub Compose(d As BrickDocument)
-            For i = 0 To Links.Count - 1
-                If d.PagePerLink AndAlso i > 0 Then d.NewPage()
-                Links(i).Compose(d)
+            For Each l In Links
+                l.Compose(d)
             Next
         End Sub
 
+        ' Builds the pages; the export below puts each link on a sheet of its own.
         Public Sub CreatePageForEachLink()
-            Document = New BrickDocument(Me, True)
+            CreateDocument()
         End Sub
 
-        ' Each grid link's captions (bold) and rows as typed values: on a sheet of its own, or one after another
-        ' on a single sheet in SingleFile mode.
+        ' Each grid link's captions (bold) and rows as typed values, on a sheet of its own.
         Public Sub ExportToXlsx(filePath As String, options As XlsxExportOptions)
             Using wb As New XLWorkbook()
-                Dim ws As IXLWorksheet = Nothing, row = 0
                 For Each grid In Links.OfType(Of PrintableComponentLinkBase)().Select(Function(l) l.Component).OfType(Of GridControl)()
-                    If ws Is Nothing OrElse options.ExportMode <> XlsxExportMode.SingleFile Then
-                        ws = wb.AddWorksheet(options.SheetName & (wb.Worksheets.Count + 1))
-                        row = 0
-                    Else
-                        row += 1
-                    End If
-                    Dim v = grid.View, cols = v.Columns.Where(Function(c) c.Visible).ToList()
-                    row += 1
+                    Dim ws = wb.AddWorksheet("Sheet" & (wb.Worksheets.Count + 1)), row = 1
+                    Dim v = grid.View, cols = v.Columns.ToList()
                     For i = 0 To cols.Count - 1
                         ws.Cell(row, i + 1).SetValue(cols(i).Caption).Style.Font.Bold = True
                     Next
@@ -66,7 +58,7 @@ Namespace DevExpress.XtraPrintingLinks
                     Next
                     ws.Columns().AdjustToContents()
                 Next
-                If ws Is Nothing Then wb.AddWorksheet(options.SheetName & 1)
+                If wb.Worksheets.Count = 0 Then wb.AddWorksheet("Sheet1")
                 wb.SaveAs(filePath)
             End Using
         End Sub
@@ -84,13 +76,10 @@ End Namespace
 
 Namespace DevExpress.XtraPrinting
     Public Enum XlsxExportMode
-        SingleFile
         SingleFilePageByPage
-        DifferentFiles
     End Enum
 
     Public Class XlsxExportOptions
         Public Property ExportMode As XlsxExportMode
-        Public Property SheetName As String = "Sheet"
     End Class
 End Namespace
