@@ -2,12 +2,6 @@
 Public Class MailTests
     Private Const Boite As String = "/var/lib/egrh-mail"
 
-    Public Sub New()
-        ' In the runner's test domain, which has no entry assembly, Mono reads application settings from
-        ' System.dll's configuration, not from tests/App.config: point the mail host at this machine here.
-        MySettings.Default("SmtpHost") = "localhost"
-    End Sub
-
     ' Writes a message in F_Mail after giving the password in F_PASS; gives the .eml that arrived.
     Private Shared Function Envoyer(objet As String, pieceJointe As String) As String
         Dim avant = IO.Directory.GetFiles(Boite)

@@ -7,7 +7,7 @@ bash stubs/setup.sh
 export MONO_IOMAP=all
 dotnet build tests/eGRH.Tests.vbproj
 log=$(mktemp)
-run() { mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Debug/net48/eGRH.Tests.dll -noshadow 2>&1 | tee "$log"; return "${PIPESTATUS[0]}"; }
+run() { mono tests/bin/Debug/net48/eGRH.Tests.exe 2>&1 | tee "$log"; return "${PIPESTATUS[0]}"; }
 # Now and then Mono fails to open the X display as it starts; such a run is started again.
 for try in 1 2 3; do
   run && exit 0
