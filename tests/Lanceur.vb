@@ -7,14 +7,17 @@ Module Lanceur
         Dim fin As New Threading.ManualResetEvent(False)
         Dim echecs = 0
         Using runner = AssemblyRunner.WithoutAppDomain(GetType(Lanceur).Assembly.Location)
-            runner.OnTestFailed = Sub(i)
-                                                echecs += 1
-                                                Console.WriteLine("[FAIL] {0}{1}{2}{1}{3}", i.TestDisplayName, Environment.NewLine, i.ExceptionMessage, i.ExceptionStackTrace)
-                                            End Sub
+            runner.OnTestFailed = Sub(i) Console.WriteLine("[FAIL] {0}{1}{2}{1}{3}", i.TestDisplayName, Environment.NewLine, i.ExceptionMessage, i.ExceptionStackTrace)
+            ' An error outside a test (a class that cannot be built or cleaned up) fails the run too.
+            runner.OnErrorMessage = Sub(i)
+                                        echecs += 1
+                                        Console.WriteLine("[ERROR] {0}{1}{2}", i.ExceptionMessage, Environment.NewLine, i.ExceptionStackTrace)
+                                    End Sub
             runner.OnExecutionComplete = Sub(i)
-                                                       Console.WriteLine("Total: {0}, Failed: {1}, Skipped: {2}, Time: {3}s", i.TotalTests, i.TestsFailed, i.TestsSkipped, i.ExecutionTime)
-                                                       fin.Set()
-                                                   End Sub
+                                             echecs += i.TestsFailed
+                                             Console.WriteLine("Total: {0}, Failed: {1}, Skipped: {2}, Time: {3}s", i.TotalTests, i.TestsFailed, i.TestsSkipped, i.ExecutionTime)
+                                             fin.Set()
+                                         End Sub
             runner.Start()
             fin.WaitOne()
             Do While runner.Status <> AssemblyRunnerStatus.Idle
