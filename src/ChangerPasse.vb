@@ -2,7 +2,9 @@ Imports Oracle.ManagedDataAccess.Client
 
 Public Class ChangerPasse
     Private Sub BT_MODIF_PASS_Click(sender As Object, e As EventArgs) Handles BT_MODIF_PASS.Click
-
+        ' The error labels show this attempt's faults only.
+        LB_PASS_DIFF.Visible = False
+        LB_PASS_INCORRECT.Visible = False
         If TB_PASS_NV.Text = "" Or TB_PASS_NV.ForeColor = Color.Red Then
             TB_PASS_NV.isPassword = False
             TB_PASS_NV.ForeColor = Color.Red

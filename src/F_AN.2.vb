@@ -39,6 +39,8 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN.DataSource = ds.Tables(0)
+        ' Closed, not disposed: Enregistrer saves through da, which opens it again.
+        conn.Close()
         ' Columns 0 to 5 (ID, date and machine hours and minutes) are read-only, so only the
         ' manual times in columns 6 to 9 can be edited. The indexes follow the SELECT order, so
         ' reordering the query changes which columns are locked.

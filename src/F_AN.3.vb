@@ -21,8 +21,8 @@ Partial Public Class F_AN
         Dim con As New OracleConnection(constr)
         con.Open()
         ' con.Open runs before the Try, so a connection failure is not caught here. Any failure
-        ' inside the Try, including in binding or column setup, shows the same "enter the ID"
-        ' message.
+        ' inside the Try, including in binding or column setup, shows the "enter the ID" message
+        ' followed by the error.
         Try
             Dim prm As New OracleParameter
             prm.OracleDbType = OracleDbType.NVarchar2
@@ -74,8 +74,9 @@ Partial Public Class F_AN
             Me.DG_AN_G.Columns(3).OptionsColumn.AllowEdit = False
             Me.DG_AN_G.Columns(4).OptionsColumn.AllowEdit = False
             Me.DG_AN_G.Columns(5).OptionsColumn.AllowEdit = False
-        Catch
-            MsgBox("Veuillez entrer l'ID de l'employé à chercher")
+        Catch ex As Exception
+            con.Dispose()
+            MsgBox("Veuillez entrer l'ID de l'employé à chercher" & vbCrLf & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -253,6 +254,7 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN.DataSource = ds.Tables(0)
+        con.Close()
 
         BT_Enregister.Enabled = True
         BT_Export.Enabled = True
@@ -347,6 +349,7 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN2.DataSource = ds.Tables(0)
+        con.Close()
 
         ' This locks all nine columns in SELECT order, from ID to Motif_Absence.
         Me.DG_AN2_G.Columns(0).OptionsColumn.AllowEdit = False
@@ -442,7 +445,7 @@ Partial Public Class F_AN
     End Sub
     ''' <summary>
     ''' Same flow as the anomaly search: the ID in TB_ID3 binds positionally to :1, an empty box
-    ''' returns no rows, and failures inside the Try show the same message.
+    ''' returns no rows, and failures inside the Try show the same message and the error.
     ''' </summary>
     Private Sub BT_RECH2_Click(sender As Object, e As EventArgs) Handles BT_RECH2.Click
         Dim constr As String
@@ -474,6 +477,7 @@ Partial Public Class F_AN
             ds = New DataSet
             da.Fill(ds)
             DG_AN2.DataSource = ds.Tables(0)
+            con.Close()
 
             BT_Enregister2.Enabled = True
             BT_Export2.Enabled = True
@@ -490,8 +494,9 @@ Partial Public Class F_AN
             Me.DG_AN2_G.Columns(7).OptionsColumn.AllowEdit = False
             Me.DG_AN2_G.Columns(8).OptionsColumn.AllowEdit = False
 
-        Catch
-            MsgBox("Veuillez entrer l'ID de l'employé à chercher")
+        Catch ex As Exception
+            con.Close()
+            MsgBox("Veuillez entrer l'ID de l'employé à chercher" & vbCrLf & ex.Message)
         End Try
     End Sub
 

@@ -57,6 +57,7 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN2.DataSource = ds.Tables(0)
+        CN.Close()
         ' These indices follow the column order of the SELECT (ID through Motif_Absence, nine
         ' columns). Reordering or removing a column changes which grid columns are locked.
         DG_AN2_G.Columns(0).OptionsColumn.AllowEdit = False
@@ -132,6 +133,7 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN2.DataSource = ds.Tables(0)
+        CN.Close()
         BT_Enregister2.Enabled = True
         BT_Export2.Enabled = True
         BT_annuler2.Enabled = True
@@ -190,6 +192,7 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN2.DataSource = ds.Tables(0)
+        CN.Close()
         BT_Enregister2.Enabled = True
         BT_Export2.Enabled = True
         BT_annuler2.Enabled = True
@@ -251,6 +254,7 @@ Partial Public Class F_AN
         ds = New DataSet
         da.Fill(ds)
         DG_AN3.DataSource = ds.Tables(0)
+        CN.Dispose()
 
         DG_AN3_G.Columns(0).OptionsColumn.AllowEdit = False
         DG_AN3_G.Columns(1).OptionsColumn.AllowEdit = False
@@ -330,12 +334,12 @@ From conge,employe
 where employe.id_employe=conge.id_employe and conge.id_employe=:1 "
             CMD.CommandType = CommandType.Text
             Dim sdr As OracleDataReader = CMD.ExecuteReader
-            ' If the employee has no leave rows, Label17 is not updated and keeps its previous
-            ' text.
+            ' If the employee has no leave rows, no balance is read and Label17 is emptied.
             If sdr.Read Then
                 Label17.ForeColor = Color.Red
                 Label17.Text = sdr("Jour_de_congé")
-
+            Else
+                Label17.Text = ""
             End If
             da = New OracleDataAdapter(CMD)
             cb = New OracleCommandBuilder(da)
@@ -380,10 +384,10 @@ where employe.id_employe=conge.id_employe and conge.id_employe=:1 "
             DG_AN4_G.Columns(1).OptionsColumn.AllowEdit = False
             DG_AN4_G.Columns(2).OptionsColumn.AllowEdit = False
         Catch Ex As Exception
-
-            ' Every failure in the block shows this same prompt, whether the ID is missing or the
-            ' database call fails.
-            MsgBox("Veuillez entrer l'ID de l'employé à chercher")
+            CN.Dispose()
+            ' Every failure in the block shows this same prompt, followed by the error, whether the
+            ' ID is missing or the database call fails.
+            MsgBox("Veuillez entrer l'ID de l'employé à chercher" & vbCrLf & Ex.Message)
         End Try
 
     End Sub
@@ -465,6 +469,7 @@ where employe.id_employe=conge.id_employe and conge.id_employe=:1 "
         ds = New DataSet
         da.Fill(ds)
         DG_AN4.DataSource = ds.Tables(0)
+        CN.Dispose()
         DG_AN4_G.Columns(0).OptionsColumn.AllowEdit = False
         DG_AN4_G.Columns(1).OptionsColumn.AllowEdit = False
         DG_AN4_G.Columns(2).OptionsColumn.AllowEdit = False

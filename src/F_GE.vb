@@ -4,8 +4,8 @@ Imports Oracle.ManagedDataAccess.Client
 Public Class F_GE
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Path of the photo currently shown. It is set by the browse button and by each lookup, and it
-    ''' is not cleared by Ajouter.
+    ''' Path of the photo currently shown. It is set by the browse button and by each lookup, and
+    ''' cleared by Ajouter.
     ''' </summary>
     Public path As String = ""
     ''' <summary>
@@ -102,8 +102,8 @@ Public Class F_GE
     Private Sub BT_Chercher_Click(sender As Object, e As EventArgs) Handles BT_Chercher.Click
         Dim Connstr As String
         Connstr = "Data Source=XE;User Id=system;Password=YOUR_PASSWORD;"
+        Dim conn As OracleConnection = New OracleConnection(Connstr)
         Try
-            Dim conn As OracleConnection = New OracleConnection(Connstr)
             conn.Open()
 
             Dim Cherch As New OracleParameter
@@ -122,8 +122,8 @@ Public Class F_GE
             If DR.Read() Then
                 ' Any exception in this block is caught below. That includes a NULL column that
                 ' cannot convert to the control's text, a date the picker rejects, or a photo file
-                ' that cannot be opened. In that case the warning is shown and the buttons keep
-                ' their earlier states.
+                ' that cannot be read. A photo path with no file behind it shows no picture. The
+                ' buttons of the previous record were disabled when TB_ID changed.
                 TB_nom.Text = DR("nom_e")
                 TB_prenom.Text = DR("prenom_e")
                 ' Any value other than exactly "H", including lowercase or NULL, selects F.
@@ -138,7 +138,7 @@ Public Class F_GE
                 DateTimePicker1.Value = DR("date_debut_contrat")
                 DateTimePicker2.Value = DR("date_fin_contrat")
                 DateTimePicker3.Value = DR("date_ns")
-                PB_Photo.Image = Image.FromFile((DR("Photo")).ToString())
+                PB_Photo.Image = If(IO.File.Exists(DR("Photo").ToString()), Image.FromFile((DR("Photo")).ToString()), Nothing)
                 PB_Photo.BackgroundImageLayout = ImageLayout.Tile
                 path = DR("Photo").ToString()
 
@@ -186,12 +186,22 @@ Public Class F_GE
                 DateTimePicker2.ResetText()
                 DateTimePicker3.ResetText()
             End If
-        Catch
-            ' The same message appears for every failure in the block, not only for an unknown
-            ' number.
-            MessageBox.Show("Veuillez entrer le numéro de l'employé", "Employé inexistant",
+        Catch ex As Exception
+            conn.Dispose()
+            ' The error itself follows the prompt, since not every failure is a wrong number.
+            MessageBox.Show("Veuillez entrer le numéro de l'employé" & vbCrLf & ex.Message, "Employé inexistant",
             MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A changed number no longer matches the record shown, so Modifier, Supprimer and Imprimer
+    ''' wait for its lookup.
+    ''' </summary>
+    Private Sub TB_ID_TextChanged(sender As Object, e As EventArgs) Handles TB_ID.TextChanged
+        BT_Modifier.Enabled = False
+        BT_Supprimer.Enabled = False
+        BT_Imprimer.Enabled = False
     End Sub
 
     Private Sub BT_Ajouter_Click(sender As Object, e As EventArgs) Handles BT_Ajouter.Click
@@ -218,6 +228,7 @@ Public Class F_GE
         DateTimePicker3.Enabled = True
 
         PB_Photo.Image = Nothing
+        path = ""
         UncheckAllRadio(Me)
         TB_nom.ResetText()
         TB_prenom.ResetText()
@@ -254,8 +265,8 @@ Public Class F_GE
     Private Sub BT_Supprimer_Click(sender As Object, e As EventArgs) Handles BT_Supprimer.Click
         If (MsgBox("Etes vous sûr de vouloir supprimer?", MsgBoxStyle.YesNo, "Suppression") = MsgBoxResult.Yes) Then
             Dim connstr As String = "Data Source=XE;User Id=system;Password=YOUR_PASSWORD;"
+            Dim conn2 As OracleConnection = New OracleConnection(connstr)
             Try
-                Dim conn2 As OracleConnection = New OracleConnection(connstr)
                 conn2.Open()
 
                 Dim p1 As New OracleParameter
@@ -296,6 +307,7 @@ Public Class F_GE
                 ' The combo is rebuilt so the deleted ID no longer appears in it.
                 MenuEmploye()
             Catch
+                conn2.Dispose()
                 MessageBox.Show("Impossible de supprimer ce employé. Veuillez contacter l’administrateur de la base de données", "Erreur de suppression",
                      MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -308,8 +320,8 @@ Public Class F_GE
         ' record, and Ajouter leaves it enabled, so that path runs the INSERT below. A successful
         ' lookup disables it, so saving after Modifier runs the UPDATE.
         If Not (BT_Ajouter.Enabled) Then
+            Dim conn As OracleConnection = New OracleConnection(connstr)
             Try
-                Dim conn As OracleConnection = New OracleConnection(connstr)
                 conn.Open()
 
                 Dim cmd As New OracleCommand
@@ -421,12 +433,13 @@ Public Class F_GE
                 conn.Dispose()
                 MenuEmploye()
             Catch
+                conn.Dispose()
                 MessageBox.Show("Erreur de modification,veuillez réessayer", "Erreur de modification",
                          MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
+            Dim conn As OracleConnection = New OracleConnection(connstr)
             Try
-                Dim conn As OracleConnection = New OracleConnection(connstr)
                 conn.Open()
 
                 Dim cmd As New OracleCommand
@@ -543,6 +556,7 @@ Public Class F_GE
                    MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Catch
+                conn.Dispose()
                 MessageBox.Show("Erreur d'insertion,veuillez réessayer", "Erreur d’insertion",
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -557,9 +571,9 @@ Public Class F_GE
         TB_ID.Text = Me.EMP_Menu.SelectedItem
         Dim Connstr As String
         Connstr = "Data Source=XE;User Id=system;Password=YOUR_PASSWORD;"
+        Dim conn As OracleConnection = New OracleConnection(Connstr)
         Try
 
-            Dim conn As OracleConnection = New OracleConnection(Connstr)
             conn.Open()
 
             Dim Cherch As New OracleParameter
@@ -586,7 +600,7 @@ Public Class F_GE
                 DateTimePicker1.Value = DR("date_debut_contrat")
                 DateTimePicker2.Value = DR("date_fin_contrat")
                 DateTimePicker3.Value = DR("date_ns")
-                PB_Photo.Image = Image.FromFile((DR("Photo")).ToString())
+                PB_Photo.Image = If(IO.File.Exists(DR("Photo").ToString()), Image.FromFile((DR("Photo")).ToString()), Nothing)
                 PB_Photo.SizeMode = PictureBoxSizeMode.StretchImage
                 path = DR("Photo").ToString()
 
@@ -634,8 +648,9 @@ Public Class F_GE
                 DateTimePicker2.ResetText()
                 DateTimePicker3.ResetText()
             End If
-        Catch
-            MessageBox.Show("Veuillez entrer le numéro de l'employé", "Employé inexistant",
+        Catch ex As Exception
+            conn.Dispose()
+            MessageBox.Show("Veuillez entrer le numéro de l'employé" & vbCrLf & ex.Message, "Employé inexistant",
             MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
@@ -706,12 +721,16 @@ Public Class F_GE
 
         ' The photo is copied at half size. For example, a 400×300 image becomes a 200×150 bitmap.
         factor = Single.Parse(0.5)
-        ' A photo must be loaded. With PB_Photo.Image set to Nothing, this constructor throws and
-        ' no page is drawn.
-        Dim bmp2 As Bitmap = New Bitmap(PB_Photo.Image)
-        Dim bmp As Bitmap = New Bitmap(CInt(bmp2.Width * factor), CInt(bmp2.Height * factor))
-        Dim g As Graphics = Graphics.FromImage(bmp)
-        g.DrawImage(bmp2, 0, 0, bmp.Width + 1, bmp.Height + 1)
+        ' An employee without a photo prints without one.
+        Dim bmp As Bitmap = Nothing
+        If PB_Photo.Image IsNot Nothing Then
+            Dim bmp2 As Bitmap = New Bitmap(PB_Photo.Image)
+            bmp = New Bitmap(CInt(bmp2.Width * factor), CInt(bmp2.Height * factor))
+            Dim g As Graphics = Graphics.FromImage(bmp)
+            g.DrawImage(bmp2, 0, 0, bmp.Width + 1, bmp.Height + 1)
+            g.Dispose()
+            bmp2.Dispose()
+        End If
 
 
         'Drawing Header
@@ -759,7 +778,14 @@ Public Class F_GE
 
         ' The scaled photo is drawn at the top left, after the text, so it would cover any text it
         ' overlaps.
-        e.Graphics.DrawImage(bmp, 100, 100)
+        If bmp IsNot Nothing Then
+            e.Graphics.DrawImage(bmp, 100, 100)
+            bmp.Dispose()
+        End If
+        printFont.Dispose()
+        printFont1.Dispose()
+        printFont2.Dispose()
+        printFont3.Dispose()
 
     End Sub
 

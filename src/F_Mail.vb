@@ -50,24 +50,26 @@ Public Class F_Mail
         mail.From = New MailAddress(r1.Item("M"))
         ' The manager's own address is also a recipient, so they get a copy of every message.
         mail.To.Add(r1.Item("M"))
+        connection.Dispose()
 
-
-        S = TB_DESTINATAIRE.Text
-        ' Add accepts several comma-separated addresses typed in one field.
-        mail.To.Add(S)
-
-        mail.Subject = TB_OBJET.Text
-        mail.Body = TB_DESCRIPTION.Text
-        client.EnableSsl = True
-        If Not String.IsNullOrEmpty(strFileName) Then
-            Dim MILE As New Attachment(strFileName)
-            mail.Attachments.Add(MILE)
-        End If
-
-        mail.Subject = TB_OBJET.Text
-
-
+        ' A recipient that is not an address, or an attachment that cannot be read, ends in the
+        ' message below too.
         Try
+            S = TB_DESTINATAIRE.Text
+            ' Add accepts several comma-separated addresses typed in one field.
+            mail.To.Add(S)
+
+            mail.Subject = TB_OBJET.Text
+            mail.Body = TB_DESCRIPTION.Text
+            client.EnableSsl = True
+            If Not String.IsNullOrEmpty(strFileName) Then
+                Dim MILE As New Attachment(strFileName)
+                mail.Attachments.Add(MILE)
+            End If
+
+            mail.Subject = TB_OBJET.Text
+
+
             client.Send(mail)
             NOTIFICATION1.Notifications(0).Body = "Le message a été envoyé a " + S
             NOTIFICATION1.ShowNotification(NOTIFICATION1.Notifications(0))
@@ -83,6 +85,10 @@ Public Class F_Mail
         Catch ex As Exception
 
             MessageBox.Show(ex.Message)
+        Finally
+            ' Releases the attached file.
+            mail.Dispose()
+            client.Dispose()
         End Try
 
     End Sub

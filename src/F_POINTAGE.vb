@@ -6,6 +6,8 @@ Public Class F_POINTAGE
     Dim cb As OracleCommandBuilder
     Dim ds As DataSet
     Public nb As Integer = 0
+    ' Day of the last deduction, for every instance of the screen: one deduction a day.
+    Shared deduit As Date
     Private Sub BT_ACTUALISER_Click(sender As Object, e As EventArgs) Handles BT_ACTUALISER.Click
 
         Dim d As Date = Date.Now
@@ -18,8 +20,8 @@ Public Class F_POINTAGE
         End If
 
         ' nb can also be 1 from Load at 9:00, so a click later in the nine o'clock hour still runs
-        ' the deduction once.
-        If (nb = 1) Then
+        ' the deduction once. A day already deducted is not deducted again.
+        If (nb = 1 And deduit <> Date.Today) Then
             Dim ch As String = "Data Source=XE;User Id=system;Password=<password>;"
             Dim cn As New OracleConnection(ch)
             cn.Open()
@@ -35,9 +37,10 @@ Public Class F_POINTAGE
             dr = cmd.ExecuteReader
             dr.Read()
             cn.Dispose()
-            ' Clearing nb stops later clicks in the hour from deducting again. A click within the
-            ' 9:00 minute sets it again.
+            ' Clearing nb stops later clicks in the hour from deducting again; deduit stops the
+            ' clicks within the 9:00 minute and a screen opened again that day.
             nb = 0
+            deduit = Date.Today
             MessageBox.Show("Mise à jour effectué", "La base de données est mise à jour", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If

@@ -49,6 +49,8 @@ Public Class F_RH
         ds = New DataSet()
         da.Fill(ds)
         DG_EMP.DataSource = ds.Tables(0)
+        ' Closed, not disposed: Enregistrer saves through da, which opens it again.
+        dbcon.Close()
         ' Column 0 is the ID alias, so employee IDs stay read-only in the grid.
         GridView1.Columns(0).OptionsColumn.AllowEdit = False
 
@@ -193,12 +195,15 @@ Public Class F_RH
             ds = New DataSet()
             da.Fill(ds)
             DG_EMP.DataSource = ds.Tables(0)
+            dbcon.Close()
+            GridView1.Columns(0).OptionsColumn.AllowEdit = False
             BT_Enregister.Enabled = True
             BT_export.Enabled = True
             BT_annuler.Enabled = True
             BT_imprimer.Enabled = True
-        Catch
-            MsgBox("Veuillez entrer l'ID de l'employé à chercher")
+        Catch ex As Exception
+            dbcon.Close()
+            MsgBox("Veuillez entrer l'ID de l'employé à chercher" & vbCrLf & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -254,6 +259,8 @@ Public Class F_RH
         ds = New DataSet()
         da.Fill(ds)
         DG_EMP.DataSource = ds.Tables(0)
+        dbcon.Close()
+        GridView1.Columns(0).OptionsColumn.AllowEdit = False
 
     End Sub
     Private Sub footerLink_CreateDetailArea(ByVal sender As Object, ByVal e As DevExpress.XtraPrinting.CreateAreaEventArgs)

@@ -15,7 +15,9 @@ Public Class F_SYSTEM
         ' If the dialog is cancelled, both the preview and the path stay as they were.
         If (open.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             '-------------------------Sélectionner le fichier --------------------------------------------
+            Dim ancien As Image = PB_PHOTO_FSYS.Image
             PB_PHOTO_FSYS.Image = Image.FromFile(open.FileName)
+            If ancien IsNot Nothing Then ancien.Dispose()
             PB_PHOTO_FSYS.BackgroundImageLayout = ImageLayout.Tile
             path = open.FileName.ToString()
             '-------------------------Fin sélection fichier --------------------------------------------
@@ -35,7 +37,9 @@ Public Class F_SYSTEM
                 Acceuil.LB_MDAVIC.Text = TB_MDAVIC.Text
             End If
             '-----Page de chargement-------
+            Dim ancien As Image = Acceuil.PictureBox1.Image
             Acceuil.PictureBox1.Image = Image.FromFile(path)
+            If ancien IsNot Nothing Then ancien.Dispose()
             Acceuil.PictureBox1.BackgroundImageLayout = ImageLayout.Tile
             ' Themes are matched on the item text shown in the list, so renaming an entry in the
             ' designer sends it to the Else palette.

@@ -98,7 +98,7 @@ Public Class F_STAT
         Dim count3 As OracleCommand = New OracleCommand    'Compter le nombre des minurtes inferier ou egale que 5 minutes 
         count3.Connection = CN3
         count3.Parameters.Add(pr4)
-        count3.CommandText = "select count(Distinct(id_employe)) D1 from pointage where  min_e_machine<=5 and jour=:2 "
+        count3.CommandText = "select count(Distinct(id_employe)) D1 from pointage where  (min_e_machine>0 and min_e_machine<=5) and jour=:2 "
         count3.CommandType = CommandType.Text
         Dim rd17 As OracleDataReader
         rd17 = count3.ExecuteReader
@@ -320,7 +320,7 @@ Public Class F_STAT
             Dim count1 As OracleCommand = New OracleCommand
             count1.Connection = cn
             count1.Parameters.Add(pr1)
-            count1.CommandText = "select count(Distinct(id_employe)) D1 from pointage where  min_e_machine<=5 and jour=:2 "
+            count1.CommandText = "select count(Distinct(id_employe)) D1 from pointage where  (min_e_machine>0 and min_e_machine<=5) and jour=:2 "
             count1.CommandType = CommandType.Text
             Dim rd17 As OracleDataReader
             rd17 = count1.ExecuteReader

@@ -28,14 +28,15 @@ Public Class F_changerMail
             cmd.CommandType = CommandType.Text
             ' ExecuteReader runs the UPDATE, and Read returns no row. An identifier that matches
             ' no row still reaches the success message.
-            Dim dr As OracleDataReader = cmd.ExecuteReader
             Try
+                Dim dr As OracleDataReader = cmd.ExecuteReader
                 dr.Read()
                 MT_MODIF_MAIL.ResetText()
                 Me.Hide()
                 MessageBox.Show("Votre adresse e_mail a été modifié", "Modification effectué", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 con.Dispose()
             Catch
+                con.Dispose()
                 MsgBox("Erreur de modification")
 
             End Try

@@ -25,58 +25,64 @@ Public Class Inscription
             Else
                 Dim cs As String = "Data Source=XE;User Id=system;Password=<password>;"
                 Dim Cnx As New OracleConnection(cs)
-                Cnx.Open()
-                Dim cm As New OracleCommand
-                cm.Connection = Cnx
-                Dim Param_ID As New OracleParameter
-                Param_ID.OracleDbType = OracleDbType.Decimal
-                Param_ID.Value = TB_ID.Text
-                Dim Param_ID1 As New OracleParameter
-                Param_ID1.OracleDbType = OracleDbType.Decimal
-                Param_ID1.Value = TB_ID.Text
-                Dim requette1 As New OracleCommand
-                requette1.Connection = Cnx
-                requette1.Parameters.Add(Param_ID)
-                requette1.CommandText = "select * from employe where id_employe=:1"
-                requette1.CommandType = CommandType.Text
-                Dim rdr1 As OracleDataReader = requette1.ExecuteReader
-                Dim requette2 As New OracleCommand
-                requette2.Connection = Cnx
-                requette2.Parameters.Add(Param_ID1)
-                requette2.CommandText = "select * from ConnectionResponsable where id_employe=:1"
-                requette2.CommandType = CommandType.Text
-                Dim rdr2 As OracleDataReader = requette2.ExecuteReader
-                If rdr2.Read Then
-                    MsgBox("existe deja dans la systeme")
-                ElseIf rdr1.Read Then
-                    Try
-                        Dim Param_POSTE As New OracleParameter
-                        Param_POSTE.OracleDbType = OracleDbType.Decimal
-                        Param_POSTE.Value = TB_ID.Text
-                        Dim Param_NOM As New OracleParameter
-                        Param_NOM.OracleDbType = OracleDbType.NVarchar2
-                        Param_NOM.Value = TB_EMAIL.Text
-                        Dim Param_CODE_ENTITE As New OracleParameter
-                        Param_CODE_ENTITE.OracleDbType = OracleDbType.NVarchar2
-                        Param_CODE_ENTITE.Value = TB_LOGIN.Text
-                        Dim Param_ACCRONYME As New OracleParameter
-                        Param_ACCRONYME.OracleDbType = OracleDbType.NVarchar2
-                        Param_ACCRONYME.Value = TB_PASS.Text
-                        cm.Parameters.Add(Param_POSTE)
-                        cm.Parameters.Add(Param_CODE_ENTITE)
-                        cm.Parameters.Add(Param_ACCRONYME)
-                        cm.Parameters.Add(Param_NOM)
-                        cm.CommandText = "INSERT INTO connectionresponsable VALUES(:1,:2,:3,:4)"
-                        cm.CommandType = CommandType.Text
-                        Dim rdr As OracleDataReader = cm.ExecuteReader
-                        MessageBox.Show("Responsable ajouté", "Ajout effectué", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        BT_VALD.Visible = False
-                    Catch
-                        MessageBox.Show("Erreur d’insertion,veuillez réessayer", "Erreur d’insertion", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End Try
-                Else
-                    MsgBox("ID employe n'existe pas!")
-                End If
+                Try
+                    Cnx.Open()
+                    Dim cm As New OracleCommand
+                    cm.Connection = Cnx
+                    Dim Param_ID As New OracleParameter
+                    Param_ID.OracleDbType = OracleDbType.Decimal
+                    Param_ID.Value = TB_ID.Text
+                    Dim Param_ID1 As New OracleParameter
+                    Param_ID1.OracleDbType = OracleDbType.Decimal
+                    Param_ID1.Value = TB_ID.Text
+                    Dim requette1 As New OracleCommand
+                    requette1.Connection = Cnx
+                    requette1.Parameters.Add(Param_ID)
+                    requette1.CommandText = "select * from employe where id_employe=:1"
+                    requette1.CommandType = CommandType.Text
+                    Dim rdr1 As OracleDataReader = requette1.ExecuteReader
+                    Dim requette2 As New OracleCommand
+                    requette2.Connection = Cnx
+                    requette2.Parameters.Add(Param_ID1)
+                    requette2.CommandText = "select * from ConnectionResponsable where id_employe=:1"
+                    requette2.CommandType = CommandType.Text
+                    Dim rdr2 As OracleDataReader = requette2.ExecuteReader
+                    If rdr2.Read Then
+                        MsgBox("existe deja dans la systeme")
+                    ElseIf rdr1.Read Then
+                        Try
+                            Dim Param_POSTE As New OracleParameter
+                            Param_POSTE.OracleDbType = OracleDbType.Decimal
+                            Param_POSTE.Value = TB_ID.Text
+                            Dim Param_NOM As New OracleParameter
+                            Param_NOM.OracleDbType = OracleDbType.NVarchar2
+                            Param_NOM.Value = TB_EMAIL.Text
+                            Dim Param_CODE_ENTITE As New OracleParameter
+                            Param_CODE_ENTITE.OracleDbType = OracleDbType.NVarchar2
+                            Param_CODE_ENTITE.Value = TB_LOGIN.Text
+                            Dim Param_ACCRONYME As New OracleParameter
+                            Param_ACCRONYME.OracleDbType = OracleDbType.NVarchar2
+                            Param_ACCRONYME.Value = TB_PASS.Text
+                            cm.Parameters.Add(Param_POSTE)
+                            cm.Parameters.Add(Param_CODE_ENTITE)
+                            cm.Parameters.Add(Param_ACCRONYME)
+                            cm.Parameters.Add(Param_NOM)
+                            cm.CommandText = "INSERT INTO connectionresponsable VALUES(:1,:2,:3,:4)"
+                            cm.CommandType = CommandType.Text
+                            Dim rdr As OracleDataReader = cm.ExecuteReader
+                            MessageBox.Show("Responsable ajouté", "Ajout effectué", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            BT_VALD.Visible = False
+                        Catch
+                            MessageBox.Show("Erreur d’insertion,veuillez réessayer", "Erreur d’insertion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Else
+                        MsgBox("ID employe n'existe pas!")
+                    End If
+                Catch
+                    MessageBox.Show("Erreur d’insertion,veuillez réessayer", "Erreur d’insertion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Finally
+                    Cnx.Dispose()
+                End Try
             End If
         End If
 
@@ -102,28 +108,28 @@ Public Class Inscription
     End Sub
 
     Private Sub TB_ID_Enter(sender As Object, e As EventArgs) Handles TB_ID.Enter
-        If TB_ID.Text <> "" Then
+        If TB_ID.ForeColor = Color.Gray Or TB_ID.ForeColor = Color.Red Then
             TB_ID.Text = ""
             TB_ID.ForeColor = Color.DimGray
         End If
     End Sub
 
     Private Sub TB_EMAIL_Enter(sender As Object, e As EventArgs) Handles TB_EMAIL.Enter
-        If TB_EMAIL.Text <> "" Then
+        If TB_EMAIL.ForeColor = Color.Gray Or TB_EMAIL.ForeColor = Color.Red Then
             TB_EMAIL.Text = ""
             TB_EMAIL.ForeColor = Color.DimGray
         End If
     End Sub
 
     Private Sub TB_LOGIN_Enter(sender As Object, e As EventArgs) Handles TB_LOGIN.Enter
-        If TB_LOGIN.Text <> "" Then
+        If TB_LOGIN.ForeColor = Color.Gray Or TB_LOGIN.ForeColor = Color.Red Then
             TB_LOGIN.Text = ""
             TB_LOGIN.ForeColor = Color.DimGray
         End If
     End Sub
 
     Private Sub TB_PASS_Enter(sender As Object, e As EventArgs) Handles TB_PASS.Enter
-        If TB_PASS.Text <> "" Then
+        If TB_PASS.ForeColor = Color.Gray Or TB_PASS.ForeColor = Color.Red Then
             TB_PASS.Text = ""
             TB_PASS.ForeColor = Color.DimGray
         End If

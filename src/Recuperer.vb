@@ -28,6 +28,7 @@ Public Class Recuperer
                 PASS.Visible = True
                 BT_REC.Enabled = False
                 BT_REC.Visible = False
+                con.Dispose()
             Else
                 MessageBox.Show("Votre adresse email est incorrecte ou inexistante dans notre systeme vous devez la saisir correctement ou s'inscrire", "Adresse e-mail incorrecte", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 BT_REC.Focus()

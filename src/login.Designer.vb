@@ -192,7 +192,7 @@ Partial Class login
         Me.BTN_INS.Text = "S'INSCRIRE"
         Me.BTN_INS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.BTN_INS.Textcolor = System.Drawing.Color.DarkMagenta
-        Me.BTN_INS.TextFont = New System.Drawing.Font("Wingdings", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BTN_INS.TextFont = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'INF_INS
         '

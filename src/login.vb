@@ -66,13 +66,15 @@ Public Class login
                 Acceuil.MPIC.Enabled = False
             End If
 
-            DataT.Read()
+            ' An account whose employee has no row or no photo file signs in without a photo.
+            Dim employe As Boolean = DataT.Read()
 
 
             test = TB_PASS.Text
             test1 = TB_LOGIN.Text
-            Acceuil.ID_PIC.Image = Image.FromFile(DataT("Photo").ToString())
-            Acceuil.UN.Text = DataT("nom_e")
+            Acceuil.ID_PIC.Image = If(employe AndAlso IO.File.Exists(DataT("Photo").ToString()), Image.FromFile(DataT("Photo").ToString()), Nothing)
+            Acceuil.UN.Text = If(employe, DataT("nom_e"), "")
+            vcon.Dispose()
             Acceuil.Show()
             Me.Hide()
         Else

@@ -170,6 +170,7 @@ Public Class AnomaliesTests
     <Fact>
     Public Sub LesCongesAnnuelEtMaladieColores_LeSoldeEtLeCalendrierDUnEmploye()
         Dim f = Ouvrir()
+        Sql("insert into employe (id_employe, nom_e, nb_conge) values (604, 'Nom', 8)")
         Ui(Sub()
                f.XtraTabControl1.SelectedTabPage = f.XtraTabPage3
                f.BT_Charger3.PerformClick()
@@ -184,6 +185,10 @@ Public Class AnomaliesTests
                Assert.Equal("20", f.Label17.Text)
                Assert.Equal(Compte("select count(*) v from calendrier"), Table(f.DG_AN4).Rows.Count)
                Assert.True(f.BT_Export3.Enabled And f.BT_Export4.Enabled)
+               ' 604 has no leave: no balance shows, not 602's.
+               Saisir(f.TB_ID4, "604")
+               Cliquer(f.BT_iD)
+               Assert.Equal("", f.Label17.Text)
            End Sub)
     End Sub
 

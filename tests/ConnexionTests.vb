@@ -14,6 +14,21 @@ Public Class ConnexionTests
     End Sub
 
     <Fact>
+    Public Sub UnResponsableSansPhotoSeConnecteAussi()
+        Sql("delete from employe where id_employe=7")
+        Sql("delete from connectionresponsable where id_employe=7")
+        Sql("insert into employe (id_employe, nom_e) values (7, 'Resp7')")
+        Sql("insert into connectionresponsable values (7, 'resp7', 'p7', 'resp7@example.com')")
+        Connecter("resp7", "p7")
+        Ui(Sub()
+               Assert.True(Forms.Acceuil.Visible)
+               Assert.Equal("Resp7", Forms.Acceuil.UN.Text)
+               Assert.Null(Forms.Acceuil.ID_PIC.Image)
+               Forms.Acceuil.Hide()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnMauvaisMotDePasseMontreLBPASS_EtLesChampsVidesDeviennentRouges()
         Ui(Sub() Forms.login.LBPASS.Visible = False)
         Connecter("admin", "faux")

@@ -64,7 +64,7 @@ Public Class EmployesTests
                Saisir(f.TB_ID, "abc")
                Cliquer(f.BT_Chercher)
            End Sub)
-        Assert.Equal({"Veuillez entrer l'ID de l'employé à chercher"}, Messages)
+        Assert.Equal({"Veuillez entrer l'ID de l'employé à chercher" & vbCrLf & "ORA-01722: invalid number"}, Messages)
     End Sub
 
     <Fact>
@@ -168,6 +168,59 @@ Public Class EmployesTests
                f.EMP_Menu.SelectedItem = "503"
                Assert.Equal({"503", "Nom503", "Autre5"}, {f.TB_ID.Text, f.TB_nom.Text, f.TB_depart.Text})
            End Sub)
+    End Sub
+
+    ' 510's photo file is missing and 511 has none: both show and print without a photo.
+    <Fact>
+    Public Sub UnEmployeSansFichierPhotoSAfficheEtSImprime()
+        Sql("insert into employe values (510, 'Nom510', 'Prénom', date '1990-05-06', 'H', 'Autre5', 'CDI', date '2020-01-01', date '2030-01-01', 20, '/nulle/part.png')")
+        Sql("insert into employe (id_employe, nom_e, prenom_e, date_ns, sexe, departement, type_contrat, date_debut_contrat, date_fin_contrat, nb_conge)" &
+            " select 511, 'Nom511', prenom_e, date_ns, sexe, departement, type_contrat, date_debut_contrat, date_fin_contrat, nb_conge from employe where id_employe=510")
+        Messages.Clear()
+        Ui(Sub()
+               Forms.F_GE = Nothing
+               Dim f = Fiche(510)
+               Assert.Equal("Nom510", f.TB_nom.Text)
+               Assert.Null(f.PB_Photo.Image)
+               Assert.True(f.BT_Modifier.Enabled)
+               f.BT_Imprimer.PerformClick()
+               f.EMP_Menu.SelectedItem = "511"
+               Assert.Equal("Nom511", f.TB_nom.Text)
+               Assert.True(f.BT_Modifier.Enabled)
+           End Sub)
+        Assert.Empty(Messages)
+    End Sub
+
+    ' A lookup that fails on the record (no end of contract) tells why.
+    <Fact>
+    Public Sub UneFicheIllisibleMontreLErreur()
+        Sql("insert into employe (id_employe, nom_e, prenom_e, date_ns, sexe, departement, type_contrat, date_debut_contrat, nb_conge)" &
+            " values (512, 'Nom512', 'Prénom', date '1990-05-06', 'H', 'Autre5', 'CDI', date '2020-01-01', 20)")
+        Messages.Clear()
+        Ui(Sub() Fiche(512))
+        Assert.Contains("DBNull", Assert.Single(Messages))
+    End Sub
+
+    ' A number typed after a lookup is not the record shown: Modifier and Supprimer wait for its lookup.
+    <Fact>
+    Public Sub UnAutreNumeroSaisiNeModifieNiNeSupprimeLaFicheAffichee()
+        Ui(Sub()
+               Dim f = Fiche(501)
+               Saisir(f.TB_ID, "503")
+               Assert.False(f.BT_Modifier.Enabled Or f.BT_Supprimer.Enabled)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AjouterSansPhotoNeGardePasCelleDeLaFichePrecedente()
+        Ui(Sub()
+               Fiche(501)
+               Dim f = Fiche(521)
+               f.BT_Ajouter.PerformClick()
+               Saisir(f.TB_nom, "Nouveau")
+               f.BT_Enregistrer.PerformClick()
+           End Sub)
+        Assert.Equal(1, Compte("select count(*) v from employe where id_employe=521 and photo is null"))
     End Sub
 
     <Fact>

@@ -54,5 +54,16 @@ Public Class MailTests
         Assert.Contains("Subject: Sans piece", second)
         Assert.DoesNotContain("rapport.txt", second)
         Assert.Empty(Messages.Skip(1))
+
+        ' No recipient: the error is shown and the message stays to be completed.
+        Messages.Clear()
+        Ui(Sub()
+               Forms.F_Mail.Show()
+               Forms.F_Mail.TB_DESTINATAIRE.Text = ""
+               Forms.F_Mail.BT_Envoyer.PerformClick()
+               Assert.True(Forms.F_Mail.Visible)
+               Forms.F_Mail.Hide()
+           End Sub)
+        Assert.Single(Messages)
     End Sub
 End Class

@@ -49,6 +49,9 @@ Public Class PointageTests
                f.nb = 1
                f.BT_ACTUALISER.Enabled = True
                f.BT_ACTUALISER.PerformClick()
+               ' Clicked again, or the screen opened again, within the 9:00 minute: the day is already deducted.
+               f.nb = 1
+               f.BT_ACTUALISER.PerformClick()
            End Sub)
         Assert.Equal({"Mise à jour effectué"}, Messages)
         Assert.Equal({9, 10, 9, 10}, Enumerable.Range(700, 4).Select(Function(i) CInt(Sql("select nb_conge v from employe where id_employe=:1", i))))

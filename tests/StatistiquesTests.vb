@@ -44,7 +44,7 @@ Public Class StatistiquesTests
 
     Private Shared Function Retards(d As Date) As Dictionary(Of String, Double)
         Dim bande = Function(de As Integer, a As Integer) Compte("select count(distinct id_employe) v from pointage where jour=:1 and min_e_machine between :2 and :3", d, de, a)
-        Return New Dictionary(Of String, Double) From {{"5min", bande(0, 5)}, {"10min", bande(6, 10)}, {"15min", bande(11, 15)}, {"+15min", bande(16, 99)}}
+        Return New Dictionary(Of String, Double) From {{"5min", bande(1, 5)}, {"10min", bande(6, 10)}, {"15min", bande(11, 15)}, {"+15min", bande(16, 99)}}
     End Function
 
     ' A fresh statistics screen (loaded now) from Acceuil's menu.
