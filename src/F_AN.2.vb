@@ -86,6 +86,8 @@ Partial Public Class F_AN
                 compositeLink.CreatePageForEachLink()
 
                 compositeLink.ExportToXlsx(dialog.FileName, optMain)
+                compositeLink.Dispose()
+                ps.Dispose()
             End If
 
         End Using

@@ -390,6 +390,8 @@ Partial Public Class F_AN
                 ' The document pages must be built before ExportToXlsx can write them.
                 cl.CreatePageForEachLink()
                 cl.ExportToXlsx(saveFile.FileName, xlsxOptions)
+                cl.Dispose()
+                printingsystem.Dispose()
 
             End If
         End Using

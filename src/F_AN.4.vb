@@ -282,6 +282,8 @@ Partial Public Class F_AN
                 ' The document has to be built from the links before it is exported.
                 slink.CreatePageForEachLink()
                 slink.ExportToXlsx(sfd.FileName, option1)
+                slink.Dispose()
+                ps.Dispose()
 
             End If
         End Using
@@ -493,6 +495,8 @@ where employe.id_employe=conge.id_employe and conge.id_employe=:1 "
                 option1.ExportMode = DevExpress.XtraPrinting.XlsxExportMode.SingleFilePageByPage
                 SimpLink.CreatePageForEachLink()
                 SimpLink.ExportToXlsx(DiaSave.FileName, option1)
+                SimpLink.Dispose()
+                PrinSys.Dispose()
             End If
         End Using
     End Sub

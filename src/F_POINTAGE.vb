@@ -101,6 +101,8 @@ Public Class F_POINTAGE
                 ' The document must be built before it can be exported.
                 cl.CreatePageForEachLink()
                 cl.ExportToXlsx(o.FileName, xo)
+                cl.Dispose()
+                ps.Dispose()
             End If
         End Using
 

@@ -82,6 +82,8 @@ Public Class F_RH
                 ' The pages must be built from the links before ExportToXlsx reads them.
                 currentLink.CreatePageForEachLink()
                 currentLink.ExportToXlsx(sfd.FileName, xlsxExportOptions)
+                currentLink.Dispose()
+                currentSystem.Dispose()
             End If
         End Using
     End Sub
