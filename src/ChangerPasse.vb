@@ -24,7 +24,7 @@ Public Class ChangerPasse
             TB_PASS_ACTUEL.Text = "*Mot de passe actuel"
 
         Else
-            If TB_PASS_ACTUEL.Text <> login.test Then
+            If TB_PASS_ACTUEL.Text <> login.motPasse Then
                 LB_PASS_INCORRECT.Visible = True
             ElseIf TB_PASS_NV.Text = TB_PASS_CONFIRM.Text And TB_PASS_CONFIRM.ForeColor <> Color.Red Then
                 Dim con As New OracleConnection("Data Source=XE;User Id=system;Password=<password>;")
@@ -35,7 +35,7 @@ Public Class ChangerPasse
 
                 Dim identifiant As New OracleParameter()
                 identifiant.OracleDbType = OracleDbType.NVarchar2
-                identifiant.Value = login.test1
+                identifiant.Value = login.identifiant
                 Dim cmd As New OracleCommand
                 cmd.Connection = con
                 cmd.Parameters.Add(pass)

@@ -3,7 +3,7 @@ Imports System.Security.Permissions
 Imports Oracle.ManagedDataAccess.Client
 Imports DevExpress.XtraEditors
 Public Class F_Mail
-    Dim S, P As String
+    Dim destinataire, motPasse As String
     Private Sub BT_FCH_Click(sender As Object, e As EventArgs) Handles BT_FCH.Click
         Dim dlg As New OpenFileDialog
         dlg.Title = "Choisir un fichier"
@@ -40,8 +40,8 @@ Public Class F_Mail
 
         Dim client As New System.Net.Mail.SmtpClient()
         Dim mail As New MailMessage
-        P = F_PASS.TB_PASSWORD_MAIL.Text
-        client.Credentials = New Net.NetworkCredential(r1.Item("M"), P)
+        motPasse = F_PASS.TB_PASSWORD_MAIL.Text
+        client.Credentials = New Net.NetworkCredential(r1.Item("M"), motPasse)
         ' Port 587 with EnableSsl set below means STARTTLS over SMTP.
         client.Port = 587
         client.Host = My.Settings.SmtpHost
@@ -55,23 +55,23 @@ Public Class F_Mail
         ' A recipient that is not an address, or an attachment that cannot be read, ends in the
         ' message below too.
         Try
-            S = TB_DESTINATAIRE.Text
+            destinataire = TB_DESTINATAIRE.Text
             ' Add accepts several comma-separated addresses typed in one field.
-            mail.To.Add(S)
+            mail.To.Add(destinataire)
 
             mail.Subject = TB_OBJET.Text
             mail.Body = TB_DESCRIPTION.Text
             client.EnableSsl = True
             If Not String.IsNullOrEmpty(strFileName) Then
-                Dim MILE As New Attachment(strFileName)
-                mail.Attachments.Add(MILE)
+                Dim pieceJointe As New Attachment(strFileName)
+                mail.Attachments.Add(pieceJointe)
             End If
 
             mail.Subject = TB_OBJET.Text
 
 
             client.Send(mail)
-            NOTIFICATION1.Notifications(0).Body = "Le message a été envoyé a " + S
+            NOTIFICATION1.Notifications(0).Body = "Le message a été envoyé a " + destinataire
             NOTIFICATION1.ShowNotification(NOTIFICATION1.Notifications(0))
             TB_DESTINATAIRE.ResetText()
             TB_OBJET.ResetText()

@@ -51,22 +51,22 @@ Public Class Inscription
                         MsgBox("existe deja dans la systeme")
                     ElseIf rdr1.Read Then
                         Try
-                            Dim Param_POSTE As New OracleParameter
-                            Param_POSTE.OracleDbType = OracleDbType.Decimal
-                            Param_POSTE.Value = TB_ID.Text
-                            Dim Param_NOM As New OracleParameter
-                            Param_NOM.OracleDbType = OracleDbType.NVarchar2
-                            Param_NOM.Value = TB_EMAIL.Text
-                            Dim Param_CODE_ENTITE As New OracleParameter
-                            Param_CODE_ENTITE.OracleDbType = OracleDbType.NVarchar2
-                            Param_CODE_ENTITE.Value = TB_LOGIN.Text
-                            Dim Param_ACCRONYME As New OracleParameter
-                            Param_ACCRONYME.OracleDbType = OracleDbType.NVarchar2
-                            Param_ACCRONYME.Value = TB_PASS.Text
-                            cm.Parameters.Add(Param_POSTE)
-                            cm.Parameters.Add(Param_CODE_ENTITE)
-                            cm.Parameters.Add(Param_ACCRONYME)
-                            cm.Parameters.Add(Param_NOM)
+                            Dim Param_ID2 As New OracleParameter
+                            Param_ID2.OracleDbType = OracleDbType.Decimal
+                            Param_ID2.Value = TB_ID.Text
+                            Dim Param_MAIL As New OracleParameter
+                            Param_MAIL.OracleDbType = OracleDbType.NVarchar2
+                            Param_MAIL.Value = TB_EMAIL.Text
+                            Dim Param_LOGIN As New OracleParameter
+                            Param_LOGIN.OracleDbType = OracleDbType.NVarchar2
+                            Param_LOGIN.Value = TB_LOGIN.Text
+                            Dim Param_PASS As New OracleParameter
+                            Param_PASS.OracleDbType = OracleDbType.NVarchar2
+                            Param_PASS.Value = TB_PASS.Text
+                            cm.Parameters.Add(Param_ID2)
+                            cm.Parameters.Add(Param_LOGIN)
+                            cm.Parameters.Add(Param_PASS)
+                            cm.Parameters.Add(Param_MAIL)
                             cm.CommandText = "INSERT INTO connectionresponsable VALUES(:1,:2,:3,:4)"
                             cm.CommandType = CommandType.Text
                             Dim rdr As OracleDataReader = cm.ExecuteReader

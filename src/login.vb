@@ -1,6 +1,6 @@
 Public Class login
-    Public test As String
-    Public test1 As String
+    Public motPasse As String
+    Public identifiant As String
     Private Sub LINK_OUBLIE_MouseHover(sender As Object, e As EventArgs) Handles LINK_OUBLIE.MouseHover
         LINK_OUBLIE.ForeColor = Color.Blue
     End Sub
@@ -70,8 +70,8 @@ Public Class login
             Dim employe As Boolean = DataT.Read()
 
 
-            test = TB_PASS.Text
-            test1 = TB_LOGIN.Text
+            motPasse = TB_PASS.Text
+            identifiant = TB_LOGIN.Text
             Acceuil.ID_PIC.Image = If(employe AndAlso IO.File.Exists(DataT("Photo").ToString()), Image.FromFile(DataT("Photo").ToString()), Nothing)
             Acceuil.UN.Text = If(employe, DataT("nom_e"), "")
             vcon.Dispose()
