@@ -12,8 +12,7 @@ Public Class Chargement
         If PG.Value = 220 Then
             Fade.ShowAsyc(Me)
         End If
-        ' Equals PG.Maximum, so this is the final tick.
-        If PG.Value = 250 Then
+        If PG.Value = PG.Maximum Then
             Me.Hide()
             login.Show()
             T1.Stop()

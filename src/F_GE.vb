@@ -19,7 +19,7 @@ Public Class F_GE
         If open1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PB_Photo.Image = Image.FromFile(open1.FileName)
             PB_Photo.BackgroundImageLayout = ImageLayout.Tile
-            path = open1.FileName.ToString()
+            path = open1.FileName
 
         End If
     End Sub
@@ -720,7 +720,7 @@ Public Class F_GE
         Dim factor As Single
 
         ' The photo is copied at half size. For example, a 400×300 image becomes a 200×150 bitmap.
-        factor = Single.Parse(0.5)
+        factor = 0.5F
         ' An employee without a photo prints without one.
         Dim bmp As Bitmap = Nothing
         If PB_Photo.Image IsNot Nothing Then

@@ -157,10 +157,10 @@ Public Class F_POINTAGE
 
         e.Graph.DrawString("FICHE EMPLOYES CONDAMNES ", New RectangleF(100, 50, 400, 20))
 
-        Dim pageinfo1__1 As PageInfoBrick = e.Graph.DrawPageInfo(DevExpress.XtraPrinting.PageInfo.DateTime, "", Color.Black, New RectangleF(0, 0, 20, 20), BorderSide.All)
-        pageinfo1__1.LineAlignment = BrickAlignment.Center
-        pageinfo1__1.Alignment = BrickAlignment.Center
-        pageinfo1__1.AutoWidth = True
+        Dim brick As PageInfoBrick = e.Graph.DrawPageInfo(DevExpress.XtraPrinting.PageInfo.DateTime, "", Color.Black, New RectangleF(0, 0, 20, 20), BorderSide.All)
+        brick.LineAlignment = BrickAlignment.Center
+        brick.Alignment = BrickAlignment.Center
+        brick.AutoWidth = True
     End Sub
 
     Private Sub BT_IMPRIMER_FPOINT_Click(sender As Object, e As EventArgs) Handles BT_IMPRIMER_FPOINT.Click

@@ -19,7 +19,7 @@ Public Class F_SYSTEM
             PB_PHOTO_FSYS.Image = Image.FromFile(open.FileName)
             If ancien IsNot Nothing Then ancien.Dispose()
             PB_PHOTO_FSYS.BackgroundImageLayout = ImageLayout.Tile
-            path = open.FileName.ToString()
+            path = open.FileName
             '-------------------------Fin sélection fichier --------------------------------------------
         End If
     End Sub
