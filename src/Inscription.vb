@@ -50,31 +50,27 @@ Public Class Inscription
                     If rdr2.Read Then
                         MsgBox("existe deja dans la systeme")
                     ElseIf rdr1.Read Then
-                        Try
-                            Dim Param_ID2 As New OracleParameter
-                            Param_ID2.OracleDbType = OracleDbType.Decimal
-                            Param_ID2.Value = TB_ID.Text
-                            Dim Param_MAIL As New OracleParameter
-                            Param_MAIL.OracleDbType = OracleDbType.NVarchar2
-                            Param_MAIL.Value = TB_EMAIL.Text
-                            Dim Param_LOGIN As New OracleParameter
-                            Param_LOGIN.OracleDbType = OracleDbType.NVarchar2
-                            Param_LOGIN.Value = TB_LOGIN.Text
-                            Dim Param_PASS As New OracleParameter
-                            Param_PASS.OracleDbType = OracleDbType.NVarchar2
-                            Param_PASS.Value = TB_PASS.Text
-                            cm.Parameters.Add(Param_ID2)
-                            cm.Parameters.Add(Param_LOGIN)
-                            cm.Parameters.Add(Param_PASS)
-                            cm.Parameters.Add(Param_MAIL)
-                            cm.CommandText = "INSERT INTO connectionresponsable VALUES(:1,:2,:3,:4)"
-                            cm.CommandType = CommandType.Text
-                            Dim rdr As OracleDataReader = cm.ExecuteReader
-                            MessageBox.Show("Responsable ajouté", "Ajout effectué", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                            BT_VALD.Visible = False
-                        Catch
-                            MessageBox.Show("Erreur d’insertion,veuillez réessayer", "Erreur d’insertion", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        End Try
+                        Dim Param_ID2 As New OracleParameter
+                        Param_ID2.OracleDbType = OracleDbType.Decimal
+                        Param_ID2.Value = TB_ID.Text
+                        Dim Param_MAIL As New OracleParameter
+                        Param_MAIL.OracleDbType = OracleDbType.NVarchar2
+                        Param_MAIL.Value = TB_EMAIL.Text
+                        Dim Param_LOGIN As New OracleParameter
+                        Param_LOGIN.OracleDbType = OracleDbType.NVarchar2
+                        Param_LOGIN.Value = TB_LOGIN.Text
+                        Dim Param_PASS As New OracleParameter
+                        Param_PASS.OracleDbType = OracleDbType.NVarchar2
+                        Param_PASS.Value = TB_PASS.Text
+                        cm.Parameters.Add(Param_ID2)
+                        cm.Parameters.Add(Param_LOGIN)
+                        cm.Parameters.Add(Param_PASS)
+                        cm.Parameters.Add(Param_MAIL)
+                        cm.CommandText = "INSERT INTO connectionresponsable VALUES(:1,:2,:3,:4)"
+                        cm.CommandType = CommandType.Text
+                        Dim rdr As OracleDataReader = cm.ExecuteReader
+                        MessageBox.Show("Responsable ajouté", "Ajout effectué", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        BT_VALD.Visible = False
                     Else
                         MsgBox("ID employe n'existe pas!")
                     End If
